@@ -1,0 +1,379 @@
+Partial Public Class frmcalculator
+    Inherits System.Windows.Forms.Form
+
+#Region " ZONE NON GÉRÉ "
+
+
+    Private Sub txtgendef_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtgendef.TextChanged
+        ' Setting Text here raises TextChanged again. The nested run sees "0" and finishes the
+        ' update before this run carries on, so the totals are computed twice.
+        If txtgendef.Text = "" Or Not IsNumeric(txtgendef.Text) Then
+            txtgendef.Text = "0"
+        End If
+        ' Values above 1,000,000 are reset to 0 rather than capped.
+        If CLng(txtgendef.Text) > 1000000 Then
+            txtgendef.Text = "0"
+        End If
+        arrayjoueur(1).general_defensif = txtgendef.Text
+        txttotaldef.Text = arrayjoueur(1).calculertotalpointdef(arrayrace(arrayjoueur(1).Type_race), cbotype.SelectedIndex, txtelitedef.Text, txtarcherdef.Text, txtsentdef.Text, txtguerrierdef.Text, txtchevauxdef.Text, txtpaysan.Text, txtmendiant.Text, txtacredef.Text, txtacreatt.Text, txtvoleurdef.Text, txtdefmagepc.Text, txtArmuresDef.Text)
+        txtchance.Text = arrayjoueur(1).calculerchance(txttotaldef.Text, txttotalatt.Text)
+    End Sub
+
+    Private Sub txtconsdef_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtconsdef.TextChanged
+        If txtconsdef.Text = "" Or Not IsNumeric(txtconsdef.Text) Then
+            txtconsdef.Text = "0"
+        End If
+        ' This is a percentage, and anything above 100 resets to 0.
+        If CLng(txtconsdef.Text) > 100 Then
+            txtconsdef.Text = "0"
+        End If
+        arrayjoueur(1).conseiller_force_defense = txtconsdef.Text
+        txttotaldef.Text = arrayjoueur(1).calculertotalpointdef(arrayrace(arrayjoueur(1).Type_race), cbotype.SelectedIndex, txtelitedef.Text, txtarcherdef.Text, txtsentdef.Text, txtguerrierdef.Text, txtchevauxdef.Text, txtpaysan.Text, txtmendiant.Text, txtacredef.Text, txtacreatt.Text, txtvoleurdef.Text, txtdefmagepc.Text, txtArmuresDef.Text)
+        txtchance.Text = arrayjoueur(1).calculerchance(txttotaldef.Text, txttotalatt.Text)
+    End Sub
+
+    Private Sub roi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles roi.CheckedChanged
+        ' Stored as 1 or 0 and read by the defence total, which is recomputed right after.
+        If roi.CheckState = CheckState.Checked Then
+            arrayjoueur(1).bonus_roi = 1
+        Else
+            arrayjoueur(1).bonus_roi = 0
+        End If
+        txttotaldef.Text = arrayjoueur(1).calculertotalpointdef(arrayrace(arrayjoueur(1).Type_race), cbotype.SelectedIndex, txtelitedef.Text, txtarcherdef.Text, txtsentdef.Text, txtguerrierdef.Text, txtchevauxdef.Text, txtpaysan.Text, txtmendiant.Text, txtacredef.Text, txtacreatt.Text, txtvoleurdef.Text, txtdefmagepc.Text, txtArmuresDef.Text)
+        txtchance.Text = arrayjoueur(1).calculerchance(txttotaldef.Text, txttotalatt.Text)
+    End Sub
+
+    Private Sub txtdefdieux_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtdefdieux.TextChanged
+        If txtdefdieux.Text = "" Or Not IsNumeric(txtdefdieux.Text) Then
+            txtdefdieux.Text = "0"
+        End If
+        ' Same 100 limit as the other percentage fields.
+        If CLng(txtdefdieux.Text) > 100 Then
+            txtdefdieux.Text = "0"
+        End If
+        arrayjoueur(1).defense_dieux = txtdefdieux.Text
+        txttotaldef.Text = arrayjoueur(1).calculertotalpointdef(arrayrace(arrayjoueur(1).Type_race), cbotype.SelectedIndex, txtelitedef.Text, txtarcherdef.Text, txtsentdef.Text, txtguerrierdef.Text, txtchevauxdef.Text, txtpaysan.Text, txtmendiant.Text, txtacredef.Text, txtacreatt.Text, txtvoleurdef.Text, txtdefmagepc.Text, txtArmuresDef.Text)
+        txtchance.Text = arrayjoueur(1).calculerchance(txttotaldef.Text, txttotalatt.Text)
+
+    End Sub
+
+    Private Sub txtacreatt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtacreatt.TextChanged
+        If txtacreatt.Text = "" Or Not IsNumeric(txtacreatt.Text) Then
+            txtacreatt.Text = "0"
+        End If
+        ' Acre counts above 100,000 reset to 0.
+        If CLng(txtacreatt.Text) > 100000 Then
+            txtacreatt.Text = "0"
+        End If
+        ' The attacker's acres feed the defence total as well as the minimum and maximum acre
+        ' estimates.
+        txttotaldef.Text = arrayjoueur(1).calculertotalpointdef(arrayrace(arrayjoueur(1).Type_race), cbotype.SelectedIndex, txtelitedef.Text, txtarcherdef.Text, txtsentdef.Text, txtguerrierdef.Text, txtchevauxdef.Text, txtpaysan.Text, txtmendiant.Text, txtacredef.Text, txtacreatt.Text, txtvoleurdef.Text, txtdefmagepc.Text, txtArmuresDef.Text)
+        txtchance.Text = arrayjoueur(1).calculerchance(txttotaldef.Text, txttotalatt.Text)
+        txtacremin.Text = arrayjoueur(0).calculermin(txtacredef.Text, txtacreatt.Text, cbotype.SelectedIndex)
+        txtacremax.Text = arrayjoueur(0).calculermax(txtacredef.Text, txtacreatt.Text, cbotype.SelectedIndex)
+    End Sub
+
+    Private Sub txtacredef_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtacredef.TextChanged
+        If txtacredef.Text = "" Or Not IsNumeric(txtacredef.Text) Then
+            txtacredef.Text = "0"
+        End If
+
+        If CLng(txtacredef.Text) > 100000 Then
+            txtacredef.Text = "0"
+        End If
+        ' Skipped when acres are 0, which avoids a division by zero. txtfort then keeps its
+        ' previous value.
+        If CLng(txtacredef.Text) <> 0 Then
+            Dim conversion As Long = txtfortunité.Text
+            Dim conversion2 As Long = txtacredef.Text
+            Dim resultat As Single
+            ' Race type 10 uses a factor of 4 and the others use 3. For example, fortune 500 over
+            ' 100 acres gives 2000 for race 10 and 1500 otherwise.
+            If arrayjoueur(1).Type_race = 10 Then
+                resultat = conversion / conversion2 * 100 * 4
+            Else
+                resultat = conversion / conversion2 * 100 * 3
+            End If
+            ' CLng rounds the Single to the nearest whole number, sending halves to the even
+            ' neighbour.
+            txtfort.Text = CLng(resultat)
+        End If
+        txttotaldef.Text = arrayjoueur(1).calculertotalpointdef(arrayrace(arrayjoueur(1).Type_race), cbotype.SelectedIndex, txtelitedef.Text, txtarcherdef.Text, txtsentdef.Text, txtguerrierdef.Text, txtchevauxdef.Text, txtpaysan.Text, txtmendiant.Text, txtacredef.Text, txtacreatt.Text, txtvoleurdef.Text, txtdefmagepc.Text, txtArmuresDef.Text)
+        txtchance.Text = arrayjoueur(1).calculerchance(txttotaldef.Text, txttotalatt.Text)
+        txtacremin.Text = arrayjoueur(0).calculermin(txtacredef.Text, txtacreatt.Text, cbotype.SelectedIndex)
+        txtacremax.Text = arrayjoueur(0).calculermax(txtacredef.Text, txtacreatt.Text, cbotype.SelectedIndex)
+    End Sub
+
+    Private Sub pandef_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pandef.Paint
+
+    End Sub
+
+    Private Sub txtfortunité_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtfortunité.TextChanged
+        If txtfortunité.Text = "" Or Not IsNumeric(txtfortunité.Text) Then
+            txtfortunité.Text = "0"
+        End If
+        If CLng(txtfortunité.Text) > 100000 Then
+            txtfortunité.Text = "0"
+        End If
+        ' Same computation as in txtacredef_TextChanged, so both must change together. Only
+        ' txtfort is refreshed here, not the totals.
+        If CLng(txtacredef.Text) <> 0 Then
+            Dim conversion As Long = txtfortunité.Text
+            Dim conversion2 As Long = txtacredef.Text
+            Dim resultat As Single
+            If arrayjoueur(1).Type_race = 10 Then
+                resultat = conversion / conversion2 * 100 * 4
+            Else
+                resultat = conversion / conversion2 * 100 * 3
+            End If
+            txtfort.Text = CLng(resultat)
+        End If
+    End Sub
+
+    Private Sub txtacremin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtacremin.TextChanged
+        If cbotype.SelectedIndex = 3 Then
+            ' Only type index 3 has this figure: the minimum acres scaled by 100/88 and then by
+            ' 0.12. For example, 88 acres gives 100, then 12.
+            txtdesmin.Text = CLng(CSng(CDbl(txtacremin.Text) * 100) / 88 * 0.12)
+        Else
+            txtdesmin.Text = CLng(0)
+        End If
+    End Sub
+
+    Private Sub cboperiode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboperiode.SelectedIndexChanged
+        ' Types 1 and 3 are not allowed in periods 0 and 2. The type is reset to 0 before the
+        ' totals are computed, so they use an allowed type.
+        If (cbotype.SelectedIndex = 1 Or cbotype.SelectedIndex = 3) And (cboperiode.SelectedIndex = 0 Or cboperiode.SelectedIndex = 2) Then
+            cbotype.SelectedIndex = 0
+        End If
+        arrayjoueur(0).periode = cboperiode.SelectedIndex
+        ' The attack total passes 0 for the two counts that the defence total takes from txtpaysan
+        ' and txtmendiant.
+        txttotalatt.Text = arrayjoueur(0).calculertotalpointatt(arrayrace(arrayjoueur(0).Type_race), cbotype.SelectedIndex, txteliteatt.Text, txtarcheratt.Text, txtsentatt.Text, txtguerrieratt.Text, txtchevaux.Text, 0, 0, txtacredef.Text, txtacreatt.Text, txtvoleuratt.Text, txtmageattpc.Text, txtArmuresAtt.Text)
+        txtacremax.Text = arrayjoueur(0).calculermax(txtacredef.Text, txtacreatt.Text, cbotype.SelectedIndex)
+        txtacremin.Text = arrayjoueur(0).calculermin(txtacredef.Text, txtacreatt.Text, cbotype.SelectedIndex)
+    End Sub
+
+    Private Sub tbcalculateur_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs)
+        Dim i As Integer
+        Select Case e.Button.Tag
+            Case 0
+                e.Button.Pushed = True
+                pancalcul.BringToFront()
+            Case 1
+                e.Button.Pushed = True
+                panperte.BringToFront()
+        End Select
+        For i = 0 To 3
+            If e.Button.Tag <> CStr(i) Then
+                tbcalculateur.Buttons(i).Pushed = False
+            End If
+        Next
+
+    End Sub
+
+    Private Sub txtsclogistique_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtsclogistique.TextChanged
+        If txtsclogistique.Text = "" Or Not IsNumeric(txtsclogistique.Text) Then
+            txtsclogistique.Text = "0"
+        End If
+        If CLng(txtsclogistique.Text) > 100 Then
+            txtsclogistique.Text = "0"
+        End If
+        arrayjoueur(0).science_logistique = txtsclogistique.Text
+        ' The return time depends on the chosen type as well as the logistics score.
+        txtjour.Text = arrayjoueur(0).calculerretour(cbotype.SelectedIndex)
+    End Sub
+
+    Private Sub panperte_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+
+    End Sub
+
+
+#End Region
+
+#Region " ZONE GÉRÉ "
+
+    Private Sub tbcalculateur_ButtonClick_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles tbcalculateur.ButtonClick
+        'On remet toutes boutons à "non enfoncé"
+        Dim ii As Integer
+
+        ' Tag 7 is the save action, so its button never stays pushed and the other buttons keep
+        ' their state.
+        If e.Button.Tag <> 7 Then
+            e.Button.Pushed = True
+        End If
+
+        Select Case e.Button.Tag
+            Case 0
+                pancalcul.BringToFront()
+            Case 1
+                panperte.BringToFront()
+            Case 2
+                'La panneau pansiege doit se trouver sur le devant et être visible
+                pansiege.BringToFront()
+            Case 3
+                ' Each click opens a new window, and earlier ones stay open.
+                Dim frmbatoz As New Form
+                frmbatoz = New frmbatiment
+                frmbatoz.Show()
+            Case 5
+                pancolle.BringToFront()
+            Case 6
+                Dim frmprofile As New Form
+                frmprofile = New frmprofil
+                frmprofile.Show()
+            Case 7
+                Dim ok As Integer
+                ' The save runs only when the answer is Yes.
+                ok = MsgBox("Voulez-vous actualiser vos informations de bases avec les informations actuelles ", MsgBoxStyle.YesNo, "Enregistrement des infos de bases")
+                If ok = vbYes Then
+                    Dim sctact, nombre_change As Integer
+                    Dim nombre_loyaute2 As Integer
+                    Dim sclogis, nombre_professionnel As Integer
+                    Dim champion, neutralite, nombre_neutralite As Integer
+                    Dim nom, prenom, batiment1, batiment2, batiment3, batiment5, batiment6, bataille As String
+                    Dim rien, general_defo As Integer
+                    Dim nombre_patriot, nombre_loyaute As Integer
+                    Dim nombre_noble, nombre_adaptatif As Integer
+                    Dim tool, batiment As String
+                    Try
+                        FileOpen(1, "profilh.dat", OpenMode.Input)
+                        For rien = 1 To 42
+                            ' Input splits fields on commas as well as on line ends, so a stored
+                            ' value containing a comma would shift every later position.
+                            Input(1, tool)
+                            ' Each line is stored as "#!value!#", and both markers are stripped
+                            ' before use.
+                            tool = Replace(tool, "!#", "")
+                            tool = Replace(tool, "#!", "")
+
+                            Select Case rien
+                                Case 1
+                                    nom = tool
+                                Case 2
+                                    prenom = tool
+                                Case 3
+                                    bataille = tool
+                                Case 4
+                                    batiment = tool
+                                Case 5
+                                    batiment5 = tool
+                                Case 6
+                                    batiment6 = tool
+                                Case 7
+                                    batiment1 = tool
+                                Case 8
+                                    batiment2 = tool
+                                Case 9
+                                    batiment3 = tool
+                                Case 30
+                                    ' Assigning to an Integer throws on a non-numeric entry. The
+                                    ' Catch then leaves this field and every later one at 0 or
+                                    ' Nothing, and those values get written back.
+                                    general_defo = tool
+                                Case 31
+                                    sctact = tool
+                                Case 32
+                                    champion = tool
+                                Case 33
+                                    neutralite = tool
+                                Case 34
+                                    sclogis = tool
+                                Case 35
+                                    nombre_patriot = tool
+                                Case 36
+                                    nombre_change = tool
+                                Case 37
+                                    nombre_loyaute2 = tool
+                                Case 38
+                                    nombre_professionnel = tool
+                                Case 39
+                                    nombre_neutralite = tool
+                                Case 40
+                                    nombre_loyaute = tool
+                                Case 41
+                                    nombre_noble = tool
+                                Case 42
+                                    nombre_adaptatif = tool
+                            End Select
+
+                        Next
+
+                        FileClose(1)
+
+                    Catch
+                        FileClose(1)
+                    End Try
+                    ' Output mode recreates the file, and the line position is the only key. This
+                    ' order must stay in step with the reading loop above: positions 1 to 9 first,
+                    ' then 20 lines from the form (positions 10 to 29), then positions 30 to 42.
+                    FileOpen(1, "profilh.dat", OpenMode.Output)
+                    PrintLine(1, "#!" & nom & "!#")
+                    PrintLine(1, "#!" & prenom & "!#")
+                    PrintLine(1, "#!" & bataille & "!#")
+                    PrintLine(1, "#!" & batiment & "!#")
+                    PrintLine(1, "#!" & batiment5 & "!#")
+                    PrintLine(1, "#!" & batiment6 & "!#")
+                    PrintLine(1, "#!" & batiment1 & "!#")
+                    PrintLine(1, "#!" & batiment2 & "!#")
+                    PrintLine(1, "#!" & batiment3 & "!#")
+                    PrintLine(1, "#!" & cboraceatt.SelectedIndex & "!#")
+                    PrintLine(1, "#!" & txtacreatt.Text & "!#")
+                    PrintLine(1, "#!" & txtsentatt.Text & "!#")
+                    PrintLine(1, "#!" & txtguerrieratt.Text & "!#")
+                    PrintLine(1, "#!" & txtarcheratt.Text & "!#")
+                    PrintLine(1, "#!" & txteliteatt.Text & "!#")
+                    PrintLine(1, "#!" & txtchevaux.Text & "!#")
+                    PrintLine(1, "#!" & txttre.Text & "!#")
+                    PrintLine(1, "#!" & txtona.Text & "!#")
+                    PrintLine(1, "#!" & cbomagieatt.SelectedIndex & "!#")
+                    PrintLine(1, "#!" & cboperiode.SelectedIndex & "!#")
+                    PrintLine(1, "#!" & txtsctactique.Text & "!#")
+                    PrintLine(1, "#!" & txtsclogistique.Text & "!#")
+                    PrintLine(1, "#!" & txtgenoff.Text & "!#")
+                    PrintLine(1, "#!" & txtconsatt.Text & "!#")
+                    PrintLine(1, "#!" & txtconsgen.Text & "!#")
+                    PrintLine(1, "#!" & txtconschevaux.Text & "!#")
+                    PrintLine(1, "#!" & txtplaceforte.Text & "!#")
+                    PrintLine(1, "#!" & txtconsjour.Text & "!#")
+                    PrintLine(1, "#!" & txtpertecons.Text & "!#")
+                    PrintLine(1, "#!" & general_defo & "!#")
+                    PrintLine(1, "#!" & sctact & "!#")
+                    PrintLine(1, "#!" & champion & "!#")
+                    PrintLine(1, "#!" & neutralite & "!#")
+                    PrintLine(1, "#!" & sclogis & "!#")
+                    PrintLine(1, "#!" & nombre_patriot & "!#")
+                    PrintLine(1, "#!" & nombre_change & "!#")
+                    PrintLine(1, "#!" & nombre_loyaute2 & "!#")
+                    PrintLine(1, "#!" & nombre_professionnel & "!#")
+                    PrintLine(1, "#!" & nombre_neutralite & "!#")
+                    PrintLine(1, "#!" & nombre_loyaute & "!#")
+                    PrintLine(1, "#!" & nombre_noble & "!#")
+                    PrintLine(1, "#!" & nombre_adaptatif & "!#")
+                    FileClose(1)
+                    MsgBox("Vos paramètres personnels ont été enregistrés avec succès", , "Enregistrement complété")
+                End If
+            Case 8
+                Dim frm As New Form
+                frm = New frmpropos
+                frm.Show()
+            ' Tag 4 and any tag not listed land here.
+            Case Else
+                'La panneau panconstr doit se trouver sur le devant et être visible
+                panconstr.BringToFront()
+        End Select
+        '----
+        If e.Button.Tag <> 7 Then
+            ' Assumes the toolbar has at least 8 buttons. Every button whose tag differs from the
+            ' clicked one is released.
+            For ii = 0 To 7
+                If tbcalculateur.Buttons(ii).Tag <> e.Button.Tag Then
+                    tbcalculateur.Buttons(ii).Pushed = False
+                End If
+            Next
+        End If
+    End Sub
+
+#End Region
+
+End Class

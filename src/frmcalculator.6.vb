@@ -1,0 +1,4 @@
+Partial Public Class frmcalculator
+    Inherits System.Windows.Forms.Form
+
+End Class
