@@ -136,7 +136,7 @@ Partial Public Class frmbatiment
             End If
             ' Same free-acre rule as the other count fields, with this field left out of the sum
             ' of buildings.
-            If CInt(Me.txtmonument.Text) > CLng(Me.txtacre.Text) - (CLng(Me.txtmaison.Text) + CLng(Me.txtferme.Text) + CLng(Me.txtscierie.Text) + CLng(Me.txttemple.Text) + CLng(Me.txtmine.Text) + CLng(Me.txttour.Text) + CLng(Me.txtauberge.Text) + CLng(Me.txtfort.Text) + CLng(Me.txtforge.Text) + CLng(Me.txtplaceforte.Text) + CLng(Me.txtatelier.Text) + CLng(IIf(Me.txtchateau.Text = "", 0, Me.txtchateau.Text))) Then
+            If CInt(Me.txtmonument.Text) > CLng(Me.txtacre.Text) - (CLng(Me.txtmaison.Text) + CLng(Me.txtferme.Text) + CLng(Me.txtscierie.Text) + CLng(Me.txttemple.Text) + CLng(Me.txtmine.Text) + CLng(Me.txttour.Text) + CLng(Me.txtauberge.Text) + CLng(Me.txtfort.Text) + CLng(Me.txtforge.Text) + CLng(Me.txtecurie.Text) + CLng(Me.txtplaceforte.Text) + CLng(Me.txtatelier.Text) + CLng(IIf(Me.txtchateau.Text = "", 0, Me.txtchateau.Text))) Then
                 MsgBox("La valeur entrée dépasse le nombre d'acre libre disponible", , "Taux supérieur")
                 Me.txtmonument.Text = 0
                 Exit Sub
@@ -152,7 +152,7 @@ Partial Public Class frmbatiment
                 Me.txtatelier.Text = 0
             End If
             ' Same free-acre rule, with this field left out of the sum of buildings.
-            If CInt(Me.txtatelier.Text) > CLng(Me.txtacre.Text) - (CLng(Me.txtmaison.Text) + CLng(Me.txtferme.Text) + CLng(Me.txtscierie.Text) + CLng(Me.txttemple.Text) + CLng(Me.txtmine.Text) + CLng(Me.txttour.Text) + CLng(Me.txtauberge.Text) + CLng(Me.txtfort.Text) + CLng(Me.txtforge.Text) + CLng(Me.txtplaceforte.Text) + CLng(Me.txtmonument.Text) + CLng(IIf(Me.txtchateau.Text = "", 0, Me.txtchateau.Text))) Then
+            If CInt(Me.txtatelier.Text) > CLng(Me.txtacre.Text) - (CLng(Me.txtmaison.Text) + CLng(Me.txtferme.Text) + CLng(Me.txtscierie.Text) + CLng(Me.txttemple.Text) + CLng(Me.txtmine.Text) + CLng(Me.txttour.Text) + CLng(Me.txtauberge.Text) + CLng(Me.txtfort.Text) + CLng(Me.txtforge.Text) + CLng(Me.txtecurie.Text) + CLng(Me.txtplaceforte.Text) + CLng(Me.txtmonument.Text) + CLng(IIf(Me.txtchateau.Text = "", 0, Me.txtchateau.Text))) Then
                 MsgBox("La valeur entrée dépasse le nombre d'acre libre disponible", , "Taux supérieur")
                 Me.txtatelier.Text = 0
                 Exit Sub

@@ -12,7 +12,7 @@ Module Modprinc
     ''' <summary>
     ''' By default matching check boxes are disabled. They are unchecked whatever etat is.
     ''' </summary>
-    Public Sub resetchk(ByRef pan As Control, Optional ByVal etat As Boolean = False)
+    Public Sub resetchk(ByVal pan As Control, Optional ByVal etat As Boolean = False)
         'il faut descendre a chaque fois 3 control placé sur un pannelg
 
         Dim chkbox As CheckBox

@@ -162,8 +162,8 @@ Partial Public Class frmbatiment
                     PrintLine(1, "#!" & CStr(eob) & "!#")
                     PrintLine(1, "#!" & CStr(eiw) & "!#")
                     PrintLine(1, "#!" & CStr(eir) & "!#")
-                    PrintLine(1, "#!" & CStr(etow) & "!#")
                     PrintLine(1, "#!" & CStr(etob) & "!#")
+                    PrintLine(1, "#!" & CStr(etow) & "!#")
                     ' Fields 30 to 42 hold free acres and then the building counts. This method
                     ' writes them but never reads them back.
                     PrintLine(1, "#!" & txtacreslibres.Text & "!#")
