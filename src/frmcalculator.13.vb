@@ -128,6 +128,8 @@ Partial Public Class frmcalculator
             ' is forced to 0.
             If cboracedef.SelectedIndex = 14 Then cboprofildef.SelectedIndex = 2
             cbomagiedef.SelectedIndex = rechercher_cercle(txtcb.Text)
+            ' The report is then formatted in HTML, in its box, for reuse in the game.
+            txtcb.Text = format_cb(txtcb.Text)
 
         Else
             ' The attacker branch uses different end labels from the defender branch, so the two
@@ -178,6 +180,7 @@ Partial Public Class frmcalculator
             txtvoleurdef.Text = CLng(rechercher_valeur_som("Voleurs", "  ", txtsom.Text))
             ' For race index 14 the profile comes from the report text instead of a fixed index.
             If cboracedef.SelectedIndex = 14 Then cboprofildef.SelectedIndex = rechercher_raceprofil(txtsom.Text)
+            txtsom.Text = format_som(txtsom.Text)
 
 
         Catch
