@@ -2,18 +2,7 @@
 ''' The military calculations panel, through the races of clsrace as frmcalculator builds them.
 ''' </summary>
 Public Class CalculMilitaireTests
-    Implements IDisposable
-
-    Private ReadOnly f As New frmcalculator
-
-    Public Sub New()
-        NouveauDossier()
-        f.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Dispose()
-    End Sub
+    Inherits AvecCalculateur
 
     <Fact>
     Public Sub Deux_races_et_leurs_troupes_donnent_les_totaux_et_la_chance()

@@ -37,6 +37,24 @@ Module Outils
 End Module
 
 ''' <summary>
+''' The main window, shown in a test's own folder, as the program starts it.
+''' </summary>
+Public MustInherit Class AvecCalculateur
+    Implements IDisposable
+
+    Protected ReadOnly f As New frmcalculator
+
+    Public Sub New()
+        NouveauDossier()
+        f.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        f.Dispose()
+    End Sub
+End Class
+
+''' <summary>
 ''' Answers each message box that opens while it lives, as a user would, by clicking the button
 ''' whose text is given (the only button where there is one), and keeps the captions it answered.
 ''' </summary>

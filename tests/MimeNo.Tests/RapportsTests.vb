@@ -2,18 +2,7 @@
 ''' The pasted reports, losses, siege and base-information save of the main window.
 ''' </summary>
 Public Class RapportsTests
-    Implements IDisposable
-
-    Private ReadOnly f As New frmcalculator
-
-    Public Sub New()
-        NouveauDossier()
-        f.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Dispose()
-    End Sub
+    Inherits AvecCalculateur
 
     <Fact>
     Public Sub La_boule_de_cristal_D_remplit_le_defenseur_et_formate_le_texte()
