@@ -1,11 +1,11 @@
 ''' <summary>
 ''' Strengths of one race, one entry of arrayrace. The eight numbers of New are the defence
 ''' strengths of sentinel, warrior, archer and elite, then their attack strengths in the same
-''' order: read so, every race keeps the unit roles of the form's labels (sentinels defend 4,
-''' warriors attack 4, archers defend 3 and attack 2), Elfe noir's archers defend 5 as
-''' cboprofildef's comment says, and Maléas, which copies a profile, has all of them 0. Then come
-''' the elite's name, the attack strength of a horse and the horses' defence pairing (1 for Humain
-''' and 3 for Amazone, as lbldefch shows; 0 for the others).
+''' order: read so, every race keeps the roles that the unit names and the FA/FD labels give
+''' (sentinels defend 4, warriors attack 4, archers defend 3 and attack 2, the elite varies), and
+''' Maléas, which copies a profile, has all of them 0. Then come the elite's name, the attack
+''' strength of a horse and the horses' defence pairing (1 for Humain and 3 for Amazone, as
+''' lbldefch shows; 0 for the others).
 ''' The form sets the bonus flags of arrayjoueur and shows a strength right after: each strength
 ''' includes them, attack ones from the attacker arrayjoueur(0), defence ones from the defender
 ''' arrayjoueur(1). Setting a strength stores its base value.
