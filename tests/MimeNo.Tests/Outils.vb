@@ -1,5 +1,3 @@
-Imports System.Collections.Generic
-
 ' The forms share the working folder, profilh.dat and VB file number 1, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 

@@ -1,5 +1,3 @@
-Imports System.Collections.Generic
-
 ''' <summary>
 ''' The profile and about windows, opened from the main window's toolbar.
 ''' </summary>
