@@ -350,7 +350,6 @@ Partial Public Class frmcalculator
         Me.txtperteona.BackColor = System.Drawing.Color.LightGray
         Me.txtperteona.Enabled = False
         Me.txtperteona.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtperteona.ForeColor = System.Drawing.Color.LightGray
         Me.txtperteona.Location = New System.Drawing.Point(128, 312)
         Me.txtperteona.Name = "txtperteona"
         Me.txtperteona.Size = New System.Drawing.Size(40, 20)
@@ -359,7 +358,6 @@ Partial Public Class frmcalculator
         Me.txtpertetre.BackColor = System.Drawing.Color.LightGray
         Me.txtpertetre.Enabled = False
         Me.txtpertetre.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtpertetre.ForeColor = System.Drawing.Color.LightGray
         Me.txtpertetre.Location = New System.Drawing.Point(128, 288)
         Me.txtpertetre.Name = "txtpertetre"
         Me.txtpertetre.Size = New System.Drawing.Size(40, 20)
@@ -464,7 +462,6 @@ Partial Public Class frmcalculator
         Me.txtSImur.BackColor = System.Drawing.Color.LightGray
         Me.txtSImur.Enabled = False
         Me.txtSImur.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtSImur.ForeColor = System.Drawing.Color.LightGray
         Me.txtSImur.Location = New System.Drawing.Point(132, 192)
         Me.txtSImur.Name = "txtSImur"
         Me.txtSImur.Size = New System.Drawing.Size(40, 20)
@@ -509,7 +506,6 @@ Partial Public Class frmcalculator
         Me.txtSIelite.BackColor = System.Drawing.Color.LightGray
         Me.txtSIelite.Enabled = False
         Me.txtSIelite.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtSIelite.ForeColor = System.Drawing.Color.LightGray
         Me.txtSIelite.Location = New System.Drawing.Point(132, 168)
         Me.txtSIelite.Name = "txtSIelite"
         Me.txtSIelite.Size = New System.Drawing.Size(40, 20)
@@ -526,7 +522,6 @@ Partial Public Class frmcalculator
         Me.txtSIGuerrier.BackColor = System.Drawing.Color.LightGray
         Me.txtSIGuerrier.Enabled = False
         Me.txtSIGuerrier.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtSIGuerrier.ForeColor = System.Drawing.Color.LightGray
         Me.txtSIGuerrier.Location = New System.Drawing.Point(132, 120)
         Me.txtSIGuerrier.Name = "txtSIGuerrier"
         Me.txtSIGuerrier.Size = New System.Drawing.Size(40, 20)
@@ -535,7 +530,6 @@ Partial Public Class frmcalculator
         Me.txtSiSent.BackColor = System.Drawing.Color.LightGray
         Me.txtSiSent.Enabled = False
         Me.txtSiSent.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtSiSent.ForeColor = System.Drawing.Color.LightGray
         Me.txtSiSent.Location = New System.Drawing.Point(132, 96)
         Me.txtSiSent.Name = "txtSiSent"
         Me.txtSiSent.Size = New System.Drawing.Size(40, 20)

@@ -703,7 +703,6 @@ Partial Public Class frmcalculator
         Me.txtelitedmax.BackColor = System.Drawing.Color.LightGray
         Me.txtelitedmax.Enabled = False
         Me.txtelitedmax.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtelitedmax.ForeColor = System.Drawing.Color.LightGray
         Me.txtelitedmax.Location = New System.Drawing.Point(128, 416)
         Me.txtelitedmax.Name = "txtelitedmax"
         Me.txtelitedmax.Size = New System.Drawing.Size(40, 20)
@@ -714,7 +713,6 @@ Partial Public Class frmcalculator
         Me.txtarcherdmax.BackColor = System.Drawing.Color.LightGray
         Me.txtarcherdmax.Enabled = False
         Me.txtarcherdmax.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtarcherdmax.ForeColor = System.Drawing.Color.LightGray
         Me.txtarcherdmax.Location = New System.Drawing.Point(128, 392)
         Me.txtarcherdmax.Name = "txtarcherdmax"
         Me.txtarcherdmax.Size = New System.Drawing.Size(40, 20)
@@ -725,7 +723,6 @@ Partial Public Class frmcalculator
         Me.txtguerrierdmax.BackColor = System.Drawing.Color.LightGray
         Me.txtguerrierdmax.Enabled = False
         Me.txtguerrierdmax.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtguerrierdmax.ForeColor = System.Drawing.Color.LightGray
         Me.txtguerrierdmax.Location = New System.Drawing.Point(128, 368)
         Me.txtguerrierdmax.Name = "txtguerrierdmax"
         Me.txtguerrierdmax.Size = New System.Drawing.Size(40, 20)
@@ -736,7 +733,6 @@ Partial Public Class frmcalculator
         Me.txtsentdmax.BackColor = System.Drawing.Color.LightGray
         Me.txtsentdmax.Enabled = False
         Me.txtsentdmax.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtsentdmax.ForeColor = System.Drawing.Color.LightGray
         Me.txtsentdmax.Location = New System.Drawing.Point(128, 344)
         Me.txtsentdmax.Name = "txtsentdmax"
         Me.txtsentdmax.Size = New System.Drawing.Size(40, 20)
@@ -747,7 +743,6 @@ Partial Public Class frmcalculator
         Me.txtelitedmin.BackColor = System.Drawing.Color.LightGray
         Me.txtelitedmin.Enabled = False
         Me.txtelitedmin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtelitedmin.ForeColor = System.Drawing.Color.LightGray
         Me.txtelitedmin.Location = New System.Drawing.Point(80, 416)
         Me.txtelitedmin.Name = "txtelitedmin"
         Me.txtelitedmin.Size = New System.Drawing.Size(40, 20)
@@ -758,7 +753,6 @@ Partial Public Class frmcalculator
         Me.txtarcherdmin.BackColor = System.Drawing.Color.LightGray
         Me.txtarcherdmin.Enabled = False
         Me.txtarcherdmin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtarcherdmin.ForeColor = System.Drawing.Color.LightGray
         Me.txtarcherdmin.Location = New System.Drawing.Point(80, 392)
         Me.txtarcherdmin.Name = "txtarcherdmin"
         Me.txtarcherdmin.Size = New System.Drawing.Size(40, 20)
@@ -769,7 +763,6 @@ Partial Public Class frmcalculator
         Me.txtguerrierdmin.BackColor = System.Drawing.Color.LightGray
         Me.txtguerrierdmin.Enabled = False
         Me.txtguerrierdmin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtguerrierdmin.ForeColor = System.Drawing.Color.LightGray
         Me.txtguerrierdmin.Location = New System.Drawing.Point(80, 368)
         Me.txtguerrierdmin.Name = "txtguerrierdmin"
         Me.txtguerrierdmin.Size = New System.Drawing.Size(40, 20)
@@ -780,7 +773,6 @@ Partial Public Class frmcalculator
         Me.txtsentdmin.BackColor = System.Drawing.Color.LightGray
         Me.txtsentdmin.Enabled = False
         Me.txtsentdmin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtsentdmin.ForeColor = System.Drawing.Color.LightGray
         Me.txtsentdmin.Location = New System.Drawing.Point(80, 344)
         Me.txtsentdmin.Name = "txtsentdmin"
         Me.txtsentdmin.Size = New System.Drawing.Size(40, 20)
@@ -861,7 +853,6 @@ Partial Public Class frmcalculator
         Me.txtelitemax.BackColor = System.Drawing.Color.LightGray
         Me.txtelitemax.Enabled = False
         Me.txtelitemax.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtelitemax.ForeColor = System.Drawing.Color.LightGray
         Me.txtelitemax.Location = New System.Drawing.Point(128, 192)
         Me.txtelitemax.Name = "txtelitemax"
         Me.txtelitemax.Size = New System.Drawing.Size(40, 20)
@@ -882,7 +873,6 @@ Partial Public Class frmcalculator
         Me.txtguerriermax.BackColor = System.Drawing.Color.LightGray
         Me.txtguerriermax.Enabled = False
         Me.txtguerriermax.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtguerriermax.ForeColor = System.Drawing.Color.LightGray
         Me.txtguerriermax.Location = New System.Drawing.Point(128, 144)
         Me.txtguerriermax.Name = "txtguerriermax"
         Me.txtguerriermax.Size = New System.Drawing.Size(40, 20)
@@ -893,7 +883,6 @@ Partial Public Class frmcalculator
         Me.txtsentmax.BackColor = System.Drawing.Color.LightGray
         Me.txtsentmax.Enabled = False
         Me.txtsentmax.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtsentmax.ForeColor = System.Drawing.Color.LightGray
         Me.txtsentmax.Location = New System.Drawing.Point(128, 120)
         Me.txtsentmax.Name = "txtsentmax"
         Me.txtsentmax.Size = New System.Drawing.Size(40, 20)
@@ -904,7 +893,6 @@ Partial Public Class frmcalculator
         Me.txtchevauxmax.BackColor = System.Drawing.Color.LightGray
         Me.txtchevauxmax.Enabled = False
         Me.txtchevauxmax.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtchevauxmax.ForeColor = System.Drawing.Color.LightGray
         Me.txtchevauxmax.Location = New System.Drawing.Point(128, 216)
         Me.txtchevauxmax.Name = "txtchevauxmax"
         Me.txtchevauxmax.Size = New System.Drawing.Size(40, 20)
@@ -915,7 +903,6 @@ Partial Public Class frmcalculator
         Me.txtelitemin.BackColor = System.Drawing.Color.LightGray
         Me.txtelitemin.Enabled = False
         Me.txtelitemin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtelitemin.ForeColor = System.Drawing.Color.LightGray
         Me.txtelitemin.Location = New System.Drawing.Point(80, 192)
         Me.txtelitemin.Name = "txtelitemin"
         Me.txtelitemin.Size = New System.Drawing.Size(40, 20)
@@ -926,7 +913,6 @@ Partial Public Class frmcalculator
         Me.txtarchermin.BackColor = System.Drawing.Color.LightGray
         Me.txtarchermin.Enabled = False
         Me.txtarchermin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtarchermin.ForeColor = System.Drawing.Color.LightGray
         Me.txtarchermin.Location = New System.Drawing.Point(80, 168)
         Me.txtarchermin.Name = "txtarchermin"
         Me.txtarchermin.Size = New System.Drawing.Size(40, 20)
@@ -937,7 +923,6 @@ Partial Public Class frmcalculator
         Me.txtguerriermin.BackColor = System.Drawing.Color.LightGray
         Me.txtguerriermin.Enabled = False
         Me.txtguerriermin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtguerriermin.ForeColor = System.Drawing.Color.LightGray
         Me.txtguerriermin.Location = New System.Drawing.Point(80, 144)
         Me.txtguerriermin.Name = "txtguerriermin"
         Me.txtguerriermin.Size = New System.Drawing.Size(40, 20)
@@ -948,7 +933,6 @@ Partial Public Class frmcalculator
         Me.txtsentmin.BackColor = System.Drawing.Color.LightGray
         Me.txtsentmin.Enabled = False
         Me.txtsentmin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtsentmin.ForeColor = System.Drawing.Color.LightGray
         Me.txtsentmin.Location = New System.Drawing.Point(80, 120)
         Me.txtsentmin.Name = "txtsentmin"
         Me.txtsentmin.Size = New System.Drawing.Size(40, 20)
@@ -995,7 +979,6 @@ Partial Public Class frmcalculator
         Me.txtchevauxmin.BackColor = System.Drawing.Color.LightGray
         Me.txtchevauxmin.Enabled = False
         Me.txtchevauxmin.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtchevauxmin.ForeColor = System.Drawing.Color.LightGray
         Me.txtchevauxmin.Location = New System.Drawing.Point(80, 216)
         Me.txtchevauxmin.Name = "txtchevauxmin"
         Me.txtchevauxmin.Size = New System.Drawing.Size(40, 20)
