@@ -37,7 +37,7 @@ Partial Public Class frmbatiment
             ' to 42 (free land and building counts) are used. Monument and workshop counts are not
             ' read.
             For lecture = 1 To 42 Step 1
-                Input(1, texte)
+                texte = LineInput(1)
                 ' Removes the "!#" and "#!" markers around each stored value.
                 texte = Replace(texte, "!#", "")
                 texte = Replace(texte, "#!", "")
@@ -188,9 +188,11 @@ Partial Public Class frmbatiment
         + CLng(txtmine.Text) + CLng(txttemple.Text) + CLng(txtforge.Text) _
         + CLng(txtecurie.Text) + CLng(txtfort.Text) + CLng(txttour.Text) + CLng(txtmonument.Text) _
         + CLng(txtatelier.Text) + CLng(txtplaceforte.Text)) * 10
-        ' Taxes and consumption depend on the job count, so they are refreshed here.
+        ' Taxes and consumption depend on the job count, and the revenue loss on taxes, so they
+        ' are refreshed here.
         calculerimpot()
         calculerconsommation()
+        calculerdimrev()
     End Sub
     Public Sub calculerpop()
         ' Example: 10 houses, 2 inns and 1 castle give 180 + 20 + 400 = 600.
@@ -320,8 +322,8 @@ Partial Public Class frmbatiment
                 txtpacreslibres.Text = 0
             End If
             ' Changing the free-land percentage resets every building count from its own
-            ' percentage.
-            ajusteracre()
+            ' percentage, then recomputes what the counts give, as a change of acres does.
+            txtacre_TextChanged(sender, e)
             ' The warning only appears when acres times the percentage is below zero.
             If ((CLng(IIf(txtacre.Text = "", 0, txtacre.Text)) * _
                        (CSng(txtpacreslibres.Text) / 100)) < 0) Then

@@ -49,12 +49,11 @@ Partial Public Class frmbatiment
                     Dim etow As Integer
                     Try
                         ' The file holds one value per line wrapped in "#!" and "!#". Only the
-                        ' first 29 fields are read, and the markers are stripped. Input also
-                        ' splits on commas, so a value containing a comma shifts every later
-                        ' field.
+                        ' first 29 fields are read, a whole line each, and the markers are
+                        ' stripped.
                         FileOpen(1, "profilh.dat", OpenMode.Input)
                         For i = 1 To 29
-                            Input(1, chaine)
+                            chaine = LineInput(1)
                             chaine = Replace(chaine, "!#", "")
                             chaine = Replace(chaine, "#!", "")
                             Select Case i
@@ -78,7 +77,7 @@ Partial Public Class frmbatiment
                                     elemair = chaine
                                 Case 10
                                     ' Fields 10 to 29 must be numeric. A non-numeric value throws
-                                    ' here and ends the reading at that field.
+                                    ' here and cancels the save.
                                     elepfew = CInt(chaine)
                                 Case 11
                                     elepfer = CLng(chaine)
@@ -122,12 +121,17 @@ Partial Public Class frmbatiment
 
                         Next
                         FileClose(1)
-                    Catch
+                    Catch ex As IO.IOException
 
-                        ' If the file is missing, is short or holds a bad number, reading stops
-                        ' and the rewrite below still runs. Fields not read are written as empty
-                        ' text or 0.
+                        ' If the file is missing or short, reading stops and the rewrite below
+                        ' still runs. Fields not read are written as empty text or 0.
                         FileClose(1)
+                    Catch
+                        ' A field that does not hold a number stops the save, and the file stays
+                        ' as it is.
+                        FileClose(1)
+                        MsgBox("Le fichier profilh.dat contient une valeur invalide, il n'a pas été modifié", vbOKOnly, "Enregistrement annulé")
+                        Exit Sub
                     End Try
                     ' Output mode truncates the file, and the whole profile is rebuilt from the
                     ' values just read plus this form's boxes. The write order must keep the
@@ -211,7 +215,7 @@ Partial Public Class frmbatiment
 
             If newgsec > 60 Then
                 MsgBox("Il est impossible d'avoir un pourcentage de maisons supérieur à 60%", vbOKOnly, "Taux supérieur")
-                txtpmaison.Text = CStr(0)
+                txtmaison.Text = CStr(0)
                 Exit Sub
             End If
 

@@ -133,7 +133,7 @@ Partial Public Class frmcalculator
                 Me.shobbit.Enabled = True
                 Me.shobbit2.Enabled = True
                 Me.slycan.Enabled = False
-                If Me.cbotype.SelectedIndex = 3 Then lblattvoleur.Text = 5
+                If Me.cbotype.SelectedIndex = 3 Then lblattvoleur.Text = 4
             Case 8
                 Me.sgargouille.Enabled = False
                 Me.samazone.Enabled = False
@@ -169,6 +169,7 @@ Partial Public Class frmcalculator
                 Me.samazone.Enabled = False
                 Me.shobbit.Enabled = False
                 Me.shobbit2.Enabled = False
+                Me.slycan.Enabled = False
                 ' Only race 14 shows the attacker profile selector. It was hidden for all races
                 ' just before the Select.
                 Me.cboprofilatt.Visible = True
@@ -184,11 +185,11 @@ Partial Public Class frmcalculator
         End Select
 
         ' Victory points round to the nearest whole number, because VB's \ converts a Double to
-        ' Long before dividing. For example, 12345 * 0.005 = 61.725 becomes 62, and then 15.5 for
+        ' Long before dividing. For example, 12345 * 0.005 = 61.725 becomes 62, and then 31 for
         ' race 13. txttotalatt must hold a number, or the multiplication throws.
         If arrayjoueur(0).Type_race = 13 Then
-            txtgenptsvic.Text = ((txttotalatt.Text * 0.005) \ 1) * 0.25
-            txtgenptsdef.Text = ((txttotalatt.Text * 0.001) \ 1) * 0.25
+            txtgenptsvic.Text = ((txttotalatt.Text * 0.005) \ 1) * 0.5
+            txtgenptsdef.Text = ((txttotalatt.Text * 0.001) \ 1) * 0.5
         Else
             txtgenptsvic.Text = ((txttotalatt.Text * 0.005) \ 1)
             txtgenptsdef.Text = ((txttotalatt.Text * 0.001) \ 1)

@@ -11,7 +11,7 @@ Partial Public Class frmcalculator
             txtgendef.Text = "0"
         End If
         ' Values above 1,000,000 are reset to 0 rather than capped.
-        If CLng(txtgendef.Text) > 1000000 Then
+        If CDbl(txtgendef.Text) > 1000000 Then
             txtgendef.Text = "0"
         End If
         arrayjoueur(1).general_defensif = txtgendef.Text
@@ -239,9 +239,8 @@ Partial Public Class frmcalculator
                     Try
                         FileOpen(1, "profilh.dat", OpenMode.Input)
                         For rien = 1 To 42
-                            ' Input splits fields on commas as well as on line ends, so a stored
-                            ' value containing a comma would shift every later position.
-                            Input(1, tool)
+                            ' A whole line is one field, commas included.
+                            tool = LineInput(1)
                             ' Each line is stored as "#!value!#", and both markers are stripped
                             ' before use.
                             tool = Replace(tool, "!#", "")
@@ -267,9 +266,8 @@ Partial Public Class frmcalculator
                                 Case 9
                                     batiment3 = tool
                                 Case 30
-                                    ' Assigning to an Integer throws on a non-numeric entry. The
-                                    ' Catch then leaves this field and every later one at 0 or
-                                    ' Nothing, and those values get written back.
+                                    ' Assigning to an Integer throws on a non-numeric entry, and
+                                    ' the Catch then cancels the save.
                                     general_defo = tool
                                 Case 31
                                     sctact = tool
@@ -301,8 +299,16 @@ Partial Public Class frmcalculator
 
                         FileClose(1)
 
-                    Catch
+                    Catch ex As IO.IOException
+                        ' A missing or short file: the fields not read are written as empty text
+                        ' or 0.
                         FileClose(1)
+                    Catch
+                        ' A field that does not hold a number stops the save, and the file stays
+                        ' as it is.
+                        FileClose(1)
+                        MsgBox("Le fichier profilh.dat contient une valeur invalide, il n'a pas été modifié", MsgBoxStyle.OkOnly, "Enregistrement annulé")
+                        Exit Sub
                     End Try
                     ' Output mode recreates the file, and the line position is the only key. This
                     ' order must stay in step with the reading loop above: positions 1 to 9 first,

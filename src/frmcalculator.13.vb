@@ -311,12 +311,13 @@ Partial Public Class frmcalculator
     End Sub
 
     Private Sub txttre_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txttre.TextChanged
-        ' An empty box is set to "0" so the CDbl in cmdsiege_Click has a number to read.
-        If txttre.Text = "" Then txttre.Text = "0"
+        ' An empty or non-numeric box is set to "0" so the CDbl in cmdsiege_Click has a number
+        ' to read.
+        If txttre.Text = "" Or IsNumeric(txttre.Text) = False Then txttre.Text = "0"
     End Sub
 
     Private Sub txtona_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtona.TextChanged
-        If txtona.Text = "" Then txtona.Text = "0"
+        If txtona.Text = "" Or IsNumeric(txtona.Text) = False Then txtona.Text = "0"
     End Sub
 
     Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
@@ -366,7 +367,8 @@ Partial Public Class frmcalculator
         Else
             arrayjoueur(1).magie_mur_defense = 0
         End If
-        txttotaldef.Text = arrayjoueur(1).calculertotalpointdef(arrayrace(arrayjoueur(1).Type_race), cbotype.SelectedIndex, txtelitedef.Text, txtarcherdef.Text, txtsentdef.Text, txtguerrierdef.Text, txtchevauxdef.Text, txtpaysan.Text, txtmendiant.Text, txtacredef.Text, txtacreatt.Text, txtvoleurdef.Text, txtdefmagepc.Text, txtArmuresDef.Text)
+        ' A hand-typed total (an1) is kept; it is recomputed with the wall when an1 is unchecked.
+        If Not an1.Checked Then txttotaldef.Text = arrayjoueur(1).calculertotalpointdef(arrayrace(arrayjoueur(1).Type_race), cbotype.SelectedIndex, txtelitedef.Text, txtarcherdef.Text, txtsentdef.Text, txtguerrierdef.Text, txtchevauxdef.Text, txtpaysan.Text, txtmendiant.Text, txtacredef.Text, txtacreatt.Text, txtvoleurdef.Text, txtdefmagepc.Text, txtArmuresDef.Text)
         txtchance.Text = arrayjoueur(1).calculerchance(txttotaldef.Text, txttotalatt.Text)
 
     End Sub

@@ -231,8 +231,9 @@ Partial Public Class frmcalculator
 
     Private Sub chkMmurlumiere_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMmurlumiere.CheckedChanged
         If chkMmurlumiere.Checked Then
-            ' magie_mur_defense holds one value shared by every wall box, and this handler writes
-            ' 0.05 or 0 without looking at the other boxes.
+            ' magie_mur_defense holds one value shared by every wall box, so the crystal wall is
+            ' cleared before the 0.05 is written.
+            chkMmurcristal.Checked = False
             arrayjoueur(1).magie_mur_defense = 0.05
         Else : arrayjoueur(1).magie_mur_defense = 0
         End If
@@ -242,16 +243,18 @@ Partial Public Class frmcalculator
 
     Private Sub txtsclogistique_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtsclogistique.KeyPress
         If CStr(e.KeyChar) = "." Then
+            e.Handled = True
             Exit Sub
         End If
     End Sub
 
     Private Sub chkMmurcristal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMmurcristal.CheckedChanged
-        ' The water and ice boxes are cleared before 0.4 is assigned, so anything their own
+        ' The water, ice and light boxes are cleared before 0.4 is assigned, so anything their own
         ' CheckedChanged handlers write to magie_mur_defense is overwritten.
         If chkMmurcristal.CheckState = CheckState.Checked Then
             chkMmureau.Checked = False
             chkMmurglace.Checked = False
+            chkMmurlumiere.Checked = False
             arrayjoueur(1).magie_mur_defense = 0.4
         Else
             arrayjoueur(1).magie_mur_defense = 0

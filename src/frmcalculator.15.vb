@@ -58,13 +58,13 @@ Partial Public Class frmcalculator
 
 	Private Sub txtArmuresDef_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtArmuresDef.TextChanged
 
-		' An empty box becomes "0" so CLng below gets a number. Assigning Text raises this
-		' TextChanged handler again.
-		If txtArmuresDef.Text = "" Then : txtArmuresDef.Text = "0"
+		' An empty or non-numeric box becomes "0" so CLng below gets a number. Assigning Text
+		' raises this TextChanged handler again.
+		If txtArmuresDef.Text = "" Or Not IsNumeric(txtArmuresDef.Text) Then : txtArmuresDef.Text = "0"
 		End If
 
 		' Pour s'empêcher de mettre + d'armures que d'élite
-		If CLng(txtArmuresDef.Text) > txtelitedef.Text Then : txtArmuresDef.Text = CLng(txtelitedef.Text)
+		If CLng(txtArmuresDef.Text) > Val(txtelitedef.Text) Then : txtArmuresDef.Text = CLng(Val(txtelitedef.Text))
 		End If
 
 		' If armour was capped above, the totals here use the capped count.
@@ -82,14 +82,14 @@ End Sub
 
 	Private Sub txtArmuresAtt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtArmuresAtt.TextChanged
 
-		' An empty box becomes "0" so CLng below gets a number. Assigning Text raises this
-		' TextChanged handler again.
-		If txtArmuresAtt.Text = "" Then : txtArmuresAtt.Text = "0"
+		' An empty or non-numeric box becomes "0" so CLng below gets a number. Assigning Text
+		' raises this TextChanged handler again.
+		If txtArmuresAtt.Text = "" Or Not IsNumeric(txtArmuresAtt.Text) Then : txtArmuresAtt.Text = "0"
 		End If
 
 		' Attack armour is capped at the elite count, as on the defence side; e.g. 50 armour with
-		' 30 elite becomes 30.
-		If CLng(txtArmuresAtt.Text) > txteliteatt.Text Then : txtArmuresAtt.Text = CLng(txteliteatt.Text)
+		' 30 elite becomes 30. A non-numeric elite count reads as 0.
+		If CLng(txtArmuresAtt.Text) > Val(txteliteatt.Text) Then : txtArmuresAtt.Text = CLng(Val(txteliteatt.Text))
 		End If
 
 		txttotalatt.Text = arrayjoueur(0).calculertotalpointatt(arrayrace(arrayjoueur(0).Type_race), cbotype.SelectedIndex, txteliteatt.Text, txtarcheratt.Text, txtsentatt.Text, txtguerrieratt.Text, txtchevaux.Text, 0, 0, txtacredef.Text, txtacreatt.Text, txtvoleuratt.Text, txtmageattpc.Text, txtArmuresAtt.Text)

@@ -177,12 +177,12 @@ Partial Public Class frmcalculator
             ' the file is missing, the Catch leaves every default above in place.
             FileOpen(1, "profilh.dat", OpenMode.Input)
             j = 1
-            ' Reads exactly 29 comma- or line-separated fields, and any after the 29th are
+            ' Reads exactly 29 fields, one a line, and any after the 29th are
             ' ignored. Fields 1 to 7 are read only to move forward and are never used. If a read
             ' or conversion fails partway, the fields applied before it stay applied and the rest
             ' keep their defaults.
             Do
-                Input(1, sauvegarde)
+                sauvegarde = LineInput(1)
                 ' The !# and #! markers wrap values in the file and are removed before use.
                 sauvegarde = Replace(sauvegarde, "!#", "") 'retirer balise
                 sauvegarde = Replace(sauvegarde, "#!", "") 'retirer balise
@@ -363,6 +363,10 @@ Partial Public Class frmcalculator
             shumain.Enabled = True
             txtpaysan.Enabled = True
             txtmendiant.Enabled = True
+        ElseIf cbotype.SelectedIndex <> 1 Then
+            ' Another race's peasants and beggars count only in attack type 1.
+            txtpaysan.Enabled = False
+            txtmendiant.Enabled = False
         End If
 
         'mort vivant

@@ -7,9 +7,9 @@ Public Class frmprofil
             FileOpen(1, "profilh.dat", OpenMode.Input)
             ligne = 1
             Do
-                ' Each Input call reads one field, so the field positions here must match the
+                ' Each LineInput call reads one field, so the field positions here must match the
                 ' PrintLine order on save.
-                Input(1, readline)
+                readline = LineInput(1)
                 readline = Replace(readline, "!#", "")
                 readline = Replace(readline, "#!", "")
 

@@ -709,8 +709,8 @@ Public Class joueur
 
     ''' <summary>
     ''' Random siege losses. Nothing is returned; results land in the *_si properties and change
-    ''' from one call to the next. A non-numeric troop or wall count shows a message and leaves
-    ''' every result at 0.
+    ''' from one call to the next. A non-numeric troop, wall or siege engine count shows a message
+    ''' and leaves every result at 0.
     ''' </summary>
     Public Function calculerarmessiege(ByVal elite As String, ByVal archer As String, ByVal sentinelle As String, ByVal guerrier As String, ByVal mur As String, ByVal onagre As String, ByVal trebuchet As String, ByVal ballis As String) As String
         Dim indice As Long
@@ -730,7 +730,8 @@ Public Class joueur
         pertemursi = 0
         If Not IsNumeric(elite) Or Not IsNumeric(archer) _
              Or Not IsNumeric(sentinelle) Or Not IsNumeric(guerrier) _
-             Or Not IsNumeric(mur) Then
+             Or Not IsNumeric(mur) Or Not IsNumeric(onagre) _
+             Or Not IsNumeric(trebuchet) Or Not IsNumeric(ballis) Then
 
             MsgBox("Valeur non-numérique dans un champ critique", 0, "Erreur de données")
             Exit Function
@@ -2033,10 +2034,10 @@ Public Class joueur
                 If CLng(tour) > 0 Then
                     tauxtour = ((tour / acre) * 3)
                     If tauxtour > 0.9 Then tauxtour = 0.9
-                    pertesentmax = pertesentmax - CLng(pertesentmax * tauxtour)
-                    pertearchermax = pertearchermax - CLng(pertearchermax * tauxtour)
-                    perteguerriermax = perteguerriermax - CLng(perteguerriermax * tauxtour)
-                    perteelitemax = perteelitemax - CLng(perteelitemax * tauxtour)
+                    pertesentmin = pertesentmin - CLng(pertesentmin * tauxtour)
+                    pertearchermin = pertearchermin - CLng(pertearchermin * tauxtour)
+                    perteguerriermin = perteguerriermin - CLng(perteguerriermin * tauxtour)
+                    perteelitemin = perteelitemin - CLng(perteelitemin * tauxtour)
                 End If
 
                 Dim bonus As Integer
@@ -2073,10 +2074,10 @@ Public Class joueur
                 If CLng(tour) > 0 Then
                     tauxtour = ((tour / acre) * 3)
                     If tauxtour > 0.9 Then tauxtour = 0.9
-                    pertesentmax = pertesentmax - CLng(pertesentmax * tauxtour)
-                    pertearchermax = pertearchermax - CLng(pertearchermax * tauxtour)
-                    perteguerriermax = perteguerriermax - CLng(perteguerriermax * tauxtour)
-                    perteelitemax = perteelitemax - CLng(perteelitemax * tauxtour)
+                    pertesentmin = pertesentmin - CLng(pertesentmin * tauxtour)
+                    pertearchermin = pertearchermin - CLng(pertearchermin * tauxtour)
+                    perteguerriermin = perteguerriermin - CLng(perteguerriermin * tauxtour)
+                    perteelitemin = perteelitemin - CLng(perteelitemin * tauxtour)
                 End If
                 Dim bonus As Integer
                 bonus = 0
@@ -2111,10 +2112,10 @@ Public Class joueur
                 If CLng(tour) > 0 Then
                     tauxtour = ((tour / acre) * 3)
                     If tauxtour > 0.9 Then tauxtour = 0.9
-                    pertesentmax = pertesentmax - CLng(pertesentmax * tauxtour)
-                    pertearchermax = pertearchermax - CLng(pertearchermax * tauxtour)
-                    perteguerriermax = perteguerriermax - CLng(perteguerriermax * tauxtour)
-                    perteelitemax = perteelitemax - CLng(perteelitemax * tauxtour)
+                    pertesentmin = pertesentmin - CLng(pertesentmin * tauxtour)
+                    pertearchermin = pertearchermin - CLng(pertearchermin * tauxtour)
+                    perteguerriermin = perteguerriermin - CLng(perteguerriermin * tauxtour)
+                    perteelitemin = perteelitemin - CLng(perteelitemin * tauxtour)
                 End If
 
                 Dim bonus As Integer
@@ -2150,10 +2151,10 @@ Public Class joueur
                 If CLng(tour) > 0 Then
                     tauxtour = ((tour / acre) * 3)
                     If tauxtour > 0.9 Then tauxtour = 0.9
-                    pertesentmax = pertesentmax - CLng(pertesentmax * tauxtour)
-                    pertearchermax = pertearchermax - CLng(pertearchermax * tauxtour)
-                    perteguerriermax = perteguerriermax - CLng(perteguerriermax * tauxtour)
-                    perteelitemax = perteelitemax - CLng(perteelitemax * tauxtour)
+                    pertesentmin = pertesentmin - CLng(pertesentmin * tauxtour)
+                    pertearchermin = pertearchermin - CLng(pertearchermin * tauxtour)
+                    perteguerriermin = perteguerriermin - CLng(perteguerriermin * tauxtour)
+                    perteelitemin = perteelitemin - CLng(perteelitemin * tauxtour)
                 End If
                 Dim bonus As Integer
                 bonus = 0
@@ -2188,10 +2189,10 @@ Public Class joueur
                 If CLng(tour) > 0 Then
                     tauxtour = ((tour / acre) * 3)
                     If tauxtour > 0.9 Then tauxtour = 0.9
-                    pertesentmax = pertesentmax - CLng(pertesentmax * tauxtour)
-                    pertearchermax = pertearchermax - CLng(pertearchermax * tauxtour)
-                    perteguerriermax = perteguerriermax - CLng(perteguerriermax * tauxtour)
-                    perteelitemax = perteelitemax - CLng(perteelitemax * tauxtour)
+                    pertesentmin = pertesentmin - CLng(pertesentmin * tauxtour)
+                    pertearchermin = pertearchermin - CLng(pertearchermin * tauxtour)
+                    perteguerriermin = perteguerriermin - CLng(perteguerriermin * tauxtour)
+                    perteelitemin = perteelitemin - CLng(perteelitemin * tauxtour)
                 End If
                 Dim bonus As Integer
                 bonus = 0

@@ -7,7 +7,7 @@ Public Class BatimentTests
     ' Fields 1 to 29, then free acres and the counts of houses, farms, sawmills, mines, inns,
     ' temples, towers, forts, forges, stables, strongholds and castles.
     Private Shared ReadOnly profilDeBase As String() = {
-        "usager", "style", "com", "roy", "1", "1", "ici", "Arthur", "Camelot",
+        "usager", "style", "com, deux", "roy", "1", "1", "ici", "Arthur", "Camelot",
         "11", "1000", "100", "200", "300", "40", "50", "6", "7", "2", "1",
         "5", "10", "1000", "3", "4", "2", "3", "1", "5",
         "0", "100", "100", "100", "100", "50", "0", "0", "0", "0", "10", "0", "1"}
@@ -52,6 +52,18 @@ Public Class BatimentTests
     End Sub
 
     <Fact>
+    Public Sub Une_valeur_invalide_annule_l_enregistrement()
+        Dim profil As String() = CType(profilDeBase.Clone(), String())
+        profil(12) = "beaucoup"
+        EcrireProfil(profil)
+        Using r As New Repondeur("Yes")
+            Cliquer(f.tbar1, f.btnenregistrer)
+            Assert.Equal({"Enregistrement des infos de bases", "Enregistrement annulé"}, r.Titres)
+        End Using
+        Assert.Equal(profil, LireProfil())
+    End Sub
+
+    <Fact>
     Public Sub Repondre_non_laisse_le_profil()
         f.txtferme.Text = "150"
         Using r As New Repondeur("No")
@@ -76,6 +88,18 @@ Public Class BatimentTests
         f.txtferme.Text = "150"
         Assert.Equal("15", f.txtpferme.Text)
         Assert.Equal("489", f.txtacreslibres.Text)
+        ' A new free-land percentage sets each count from its percentage again, and what it gives.
+        f.txtferme.Text = "153"
+        f.txtpacreslibres.Text = "40"
+        Assert.Equal("150", f.txtferme.Text)
+        Assert.Equal("6000", f.txtnourriture.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Des_ecuries_de_plus_donnent_chevaux_emplois_et_revenus()
+        f.txtecurie.Text = "20"
+        Assert.Equal({"2000", "3200", "17600"}, {f.txtchevaux.Text, f.txtemploi.Text, f.txtimpot.Text})
+        Assert.Equal({"3110", "27990"}, {f.txtdimrev.Text, f.txtrevenus.Text}) ' 10 % of 13500 + 17600
     End Sub
 
     <Fact>
@@ -98,6 +122,12 @@ Public Class BatimentTests
         f.txtmine.Text = ""
         Assert.Equal("0", f.txtmine.Text)
         Assert.Equal("1000", f.txtor.Text)
+        Using r As New Repondeur("OK")
+            f.txtmaison.Text = "700"
+            Assert.Equal({"Taux supérieur"}, r.Titres)
+        End Using
+        Assert.Equal("0", f.txtmaison.Text)
+        Assert.Equal("900", f.txtpop.Text) ' 50 inns and the castle
         Using r As New Repondeur("OK")
             f.txtpmaison.Text = "61"
             Assert.Equal({"Taux supérieur"}, r.Titres)

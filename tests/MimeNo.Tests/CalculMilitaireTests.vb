@@ -70,5 +70,37 @@ Public Class CalculMilitaireTests
         Assert.Equal("400", f.txttotalatt.Text)
         f.txtguerrieratt.Text = "cent"
         Assert.Equal("0", f.txttotalatt.Text)
+        ' Armour is a number, and no more than the elites, read as 0 when not a number.
+        For Each armures As TextBox In {f.txtArmuresAtt, f.txtArmuresDef}
+            armures.Text = "x"
+            Assert.Equal("0", armures.Text)
+        Next
+        f.txtelitedef.Text = "dix"
+        f.txtArmuresDef.Text = "5"
+        Assert.Equal("0", f.txtArmuresDef.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Les_voleurs_du_Hobbit_valent_4_quel_que_soit_l_ordre()
+        f.cboperiode.SelectedIndex = 1 ' war: a type 3 attack is allowed
+        f.cbotype.SelectedIndex = 3
+        f.cboraceatt.SelectedIndex = 7
+        Assert.Equal("4", f.lblattvoleur.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Le_genie_ne_garde_qu_un_mur()
+        f.cboracedef.SelectedIndex = 6 ' Génie: every wall can be checked
+        f.txtelitedef.Text = "100"
+        f.chkMmurcristal.Checked = True
+        Assert.Equal("1400", f.txttotaldef.Text)
+        f.chkMmurlumiere.Checked = True
+        Assert.False(f.chkMmurcristal.Checked)
+        Assert.Equal("1050", f.txttotaldef.Text)
+        f.chkMmurcristal.Checked = True
+        Assert.False(f.chkMmurlumiere.Checked)
+        Assert.Equal("1400", f.txttotaldef.Text)
+        f.chkMmurcristal.Checked = False
+        Assert.Equal("1000", f.txttotaldef.Text)
     End Sub
 End Class

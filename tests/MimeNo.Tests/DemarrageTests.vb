@@ -9,7 +9,7 @@ Public Class DemarrageTests
 
     <Fact>
     Public Sub Le_chargement_restaure_l_attaquant_du_profil()
-        EcrireProfil("usager", "style", "com", "roy", "1", "1", "ici", "Arthur", "Camelot",
+        EcrireProfil("usager", "style", "com, deux", "roy", "1", "1", "ici", "Arthur", "Camelot",
                      "11", "1500", "100", "200", "300", "40", "50", "6", "7", "2", "1",
                      "5", "10", "1000", "3", "4", "2", "3", "1", "5")
         Using f As New frmcalculator

@@ -34,9 +34,9 @@ Public Class ProfilTests
 
     <Fact>
     Public Sub Le_profil_se_charge_et_chaque_controle_se_voit()
-        EcrireProfil("Arthur42", "Voleur", "Bonjour", "Mon royaume", "2", "http://exemple.org", "Québec", "Arthur", "Camelot", "11")
+        EcrireProfil("Arthur42", "Voleur", "Bonjour, à tous", "Mon royaume", "2", "http://exemple.org", "Québec", "Arthur", "Camelot", "11")
         Dim p As frmprofil = Ouvrir(Of frmprofil)(principale.butedit)
-        Assert.Equal({"Arthur42", "Voleur", "Bonjour", "Mon royaume", "http://exemple.org", "Québec", "Arthur", "Camelot"},
+        Assert.Equal({"Arthur42", "Voleur", "Bonjour, à tous", "Mon royaume", "http://exemple.org", "Québec", "Arthur", "Camelot"},
                      {p.txtusager.Text, p.cbostyle.Text, p.txtcomgen.Text, p.txtcomroy.Text, p.txturl.Text, p.txtprovenance.Text, p.txtseigneur.Text, p.txtseigneurie.Text})
         Assert.True(p.optf.Checked)
         Assert.Equal(8, p.cbostyle.Items.Count)

@@ -73,6 +73,10 @@ Public Class RapportsTests
         Assert.Equal({"60", "120", "40", "100"}, {f.txtsentmax.Text, f.txtguerriermax.Text, f.txtarchermax.Text, f.txtchevauxmax.Text})
         Assert.Equal({"30", "20"}, {f.txtguerrierdmin.Text, f.txtarcherdmin.Text})
         Assert.Equal({"50", "20"}, {f.txtguerrierdmax.Text, f.txtarcherdmax.Text})
+        f.txtacredef.Text = "1000"
+        f.txtTGdef.Text = "100" ' the towers spare 30 % of the defender's losses
+        f.cmdperte.PerformClick()
+        Assert.Equal({"21", "14"}, {f.txtguerrierdmin.Text, f.txtarcherdmin.Text})
     End Sub
 
     <Fact>
@@ -96,16 +100,19 @@ Public Class RapportsTests
     Public Sub Le_siege_refuse_un_nombre_de_troupes_non_numerique()
         f.txtsentdef.Text = "dix"
         f.txtona.Text = "100"
+        f.txttre.Text = "cent"
         Using r As New Repondeur("OK")
             f.cmdsiege.PerformClick()
             Assert.Equal({"Erreur de données"}, r.Titres)
         End Using
+        Assert.Equal("0", f.txtpertetre.Text)
         Assert.Equal({"0", "0", "0", "0", "0"}, {f.txtSiSent.Text, f.txtSIGuerrier.Text, f.txtSIarcher.Text, f.txtSIelite.Text, f.txtSImur.Text})
     End Sub
 
     <Fact>
     Public Sub Enregistrer_les_infos_de_base_reecrit_les_champs_10_a_29()
         Dim profil As String() = Enumerable.Range(1, 42).Select(Function(i) CStr(i)).ToArray()
+        profil(2) = "3, trois"
         profil(9) = "0"
         profil(18) = "0"
         profil(19) = "0"
@@ -122,5 +129,17 @@ Public Class RapportsTests
         Assert.Equal({"11", "1500", "0", "250"}, lu.Skip(9).Take(4))
         Assert.Equal(profil.Skip(29), lu.Skip(29))
         Assert.Equal(42, lu.Length)
+    End Sub
+
+    <Fact>
+    Public Sub Une_valeur_invalide_annule_l_enregistrement_des_infos_de_base()
+        Dim profil As String() = Enumerable.Range(1, 42).Select(Function(i) CStr(i)).ToArray()
+        profil(30) = "beaucoup"
+        EcrireProfil(profil)
+        Using r As New Repondeur("Yes")
+            Cliquer(f.tbcalculateur, f.butsave)
+            Assert.Equal({"Enregistrement des infos de bases", "Enregistrement annulé"}, r.Titres)
+        End Using
+        Assert.Equal(profil, LireProfil())
     End Sub
 End Class
