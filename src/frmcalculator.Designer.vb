@@ -1099,9 +1099,9 @@ Partial Public Class frmcalculator
         Me.chkMmurelectrique.Size = New System.Drawing.Size(72, 24)
         Me.chkMmurelectrique.TabIndex = 52
         Me.chkMmurelectrique.Text = "électrique"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeComponentAttaquant()
+        InitializeComponentPertes()
+        InitializeComponentPanneaux()
     End Sub
 
 End Class

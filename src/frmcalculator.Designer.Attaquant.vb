@@ -9,7 +9,7 @@ Partial Public Class frmcalculator
 
 #Region " On Fait le Design "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentAttaquant()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmcalculator))
         Me.Label16.Location = New System.Drawing.Point(224, 76)
         Me.Label16.Name = "Label16"

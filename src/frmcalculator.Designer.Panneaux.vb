@@ -3,7 +3,7 @@ Partial Public Class frmcalculator
 
 #Region "Code généré par le Concepteur Windows Form "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPanneaux()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmcalculator))
 
         Me.pancalcul.Controls.Add(Me.Label59)

@@ -1,4 +1,0 @@
-Partial Public Class frmcalculator
-    Inherits System.Windows.Forms.Form
-
-End Class
