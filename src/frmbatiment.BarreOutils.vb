@@ -14,39 +14,38 @@ Partial Public Class frmbatiment
             Case 0
                 intconf = MsgBox("Voulez-vous actualiser vos taux de batiement (incluant votre nombre acres) avec les informations de ce formulaire ", vbYesNo, "Enregistrement des infos de bases")
 
-                ' 6 is the Yes result returned by MsgBox.
-                If intconf = 6 Then
+                If intconf = vbYes Then
                     Dim i As Integer
                     Dim chaine As String
-                    Dim elametair As String
-                    Dim elference As String
-                    Dim eloutiw As String
-                    Dim eloutir As String
-                    Dim eleclou As String
-                    Dim eleclob As String
-                    Dim eleclor As String
-                    Dim elemaiw As String
-                    Dim elemair As String
-                    Dim elepfew As Integer
-                    Dim elepfer As Long
-                    Dim eleflaw As Long
-                    Dim eleflar As Long
-                    Dim elegeniw As Long
-                    Dim elegenir As Long
-                    Dim elepiedw As Long
-                    Dim elepiedr As Long
-                    Dim elecheb As Long
-                    Dim elecher As Integer
-                    Dim eleaigb As Integer
-                    Dim eleaigr As Integer
-                    Dim eleziw As Integer
-                    Dim ezr As Long
-                    Dim ehf As Integer
-                    Dim eob As Integer
-                    Dim eiw As Integer
-                    Dim eir As Integer
-                    Dim etob As Integer
-                    Dim etow As Integer
+                    Dim usager As String
+                    Dim style As String
+                    Dim comgen As String
+                    Dim comroy As String
+                    Dim sexe As String
+                    Dim url As String
+                    Dim provenance As String
+                    Dim seigneur As String
+                    Dim seigneurie As String
+                    Dim race As Integer
+                    Dim acres As Long
+                    Dim sentinelles As Long
+                    Dim guerriers As Long
+                    Dim archers As Long
+                    Dim elites As Long
+                    Dim chevaux As Long
+                    Dim trebuchets As Long
+                    Dim onagres As Long
+                    Dim magie As Integer
+                    Dim periode As Integer
+                    Dim sctactique As Integer
+                    Dim sclogistique As Integer
+                    Dim genoff As Long
+                    Dim consatt As Integer
+                    Dim consgen As Integer
+                    Dim conschevaux As Integer
+                    Dim placeforte As Integer
+                    Dim consjour As Integer
+                    Dim pertecons As Integer
                     Try
                         ' The file holds one value per line wrapped in "#!" and "!#". Only the
                         ' first 29 fields are read, a whole line each, and the markers are
@@ -58,65 +57,65 @@ Partial Public Class frmbatiment
                             chaine = Replace(chaine, "#!", "")
                             Select Case i
                                 Case 1
-                                    elametair = chaine
+                                    usager = chaine
                                 Case 2
-                                    elference = chaine
+                                    style = chaine
                                 Case 3
-                                    eloutiw = chaine
+                                    comgen = chaine
                                 Case 4
-                                    eloutir = chaine
+                                    comroy = chaine
                                 Case 5
-                                    eleclou = chaine
+                                    sexe = chaine
                                 Case 6
-                                    eleclob = chaine
+                                    url = chaine
                                 Case 7
-                                    eleclor = chaine
+                                    provenance = chaine
                                 Case 8
-                                    elemaiw = chaine
+                                    seigneur = chaine
                                 Case 9
-                                    elemair = chaine
+                                    seigneurie = chaine
                                 Case 10
                                     ' Fields 10 to 29 must be numeric. A non-numeric value throws
                                     ' here and cancels the save.
-                                    elepfew = CInt(chaine)
+                                    race = CInt(chaine)
                                 Case 11
-                                    elepfer = CLng(chaine)
+                                    acres = CLng(chaine)
                                 Case 12
-                                    eleflaw = CLng(chaine)
+                                    sentinelles = CLng(chaine)
                                 Case 13
-                                    eleflar = CLng(chaine)
+                                    guerriers = CLng(chaine)
                                 Case 14
-                                    elegeniw = CLng(chaine)
+                                    archers = CLng(chaine)
                                 Case 15
-                                    elegenir = CLng(chaine)
+                                    elites = CLng(chaine)
                                 Case 16
-                                    elepiedw = CLng(chaine)
+                                    chevaux = CLng(chaine)
                                 Case 17
-                                    elepiedr = CLng(chaine)
+                                    trebuchets = CLng(chaine)
                                 Case 18
-                                    elecheb = CLng(chaine)
+                                    onagres = CLng(chaine)
                                 Case 19
-                                    elecher = CInt(chaine)
+                                    magie = CInt(chaine)
                                 Case 20
-                                    eleaigb = CInt(chaine)
+                                    periode = CInt(chaine)
                                 Case 21
-                                    eleaigr = CInt(chaine)
+                                    sctactique = CInt(chaine)
                                 Case 22
-                                    eleziw = CInt(chaine)
+                                    sclogistique = CInt(chaine)
                                 Case 23
-                                    ezr = CLng(chaine)
+                                    genoff = CLng(chaine)
                                 Case 24
-                                    ehf = CInt(chaine)
+                                    consatt = CInt(chaine)
                                 Case 25
-                                    eob = CInt(chaine)
+                                    consgen = CInt(chaine)
                                 Case 26
-                                    eiw = CInt(chaine)
+                                    conschevaux = CInt(chaine)
                                 Case 27
-                                    eir = CInt(chaine)
+                                    placeforte = CInt(chaine)
                                 Case 28
-                                    etob = CInt(chaine)
+                                    consjour = CInt(chaine)
                                 Case 29
-                                    etow = CInt(chaine)
+                                    pertecons = CInt(chaine)
                             End Select
 
                         Next
@@ -137,37 +136,37 @@ Partial Public Class frmbatiment
                     ' values just read plus this form's boxes. The write order must keep the
                     ' positions the loop above reads.
                     FileOpen(1, "profilh.dat", OpenMode.Output)
-                    PrintLine(1, "#!" & elametair & "!#")
-                    PrintLine(1, "#!" & elference & "!#")
-                    PrintLine(1, "#!" & eloutiw & "!#")
-                    PrintLine(1, "#!" & eloutir & "!#")
-                    PrintLine(1, "#!" & eleclou & "!#")
-                    PrintLine(1, "#!" & eleclob & "!#")
-                    PrintLine(1, "#!" & eleclor & "!#")
-                    PrintLine(1, "#!" & elemaiw & "!#")
-                    PrintLine(1, "#!" & elemair & "!#")
-                    PrintLine(1, "#!" & CStr(elepfew) & "!#")
-                    ' Field 11 takes this form's acre count. The value read into elepfer is
+                    PrintLine(1, "#!" & usager & "!#")
+                    PrintLine(1, "#!" & style & "!#")
+                    PrintLine(1, "#!" & comgen & "!#")
+                    PrintLine(1, "#!" & comroy & "!#")
+                    PrintLine(1, "#!" & sexe & "!#")
+                    PrintLine(1, "#!" & url & "!#")
+                    PrintLine(1, "#!" & provenance & "!#")
+                    PrintLine(1, "#!" & seigneur & "!#")
+                    PrintLine(1, "#!" & seigneurie & "!#")
+                    PrintLine(1, "#!" & race & "!#")
+                    ' Field 11 takes this form's acre count. The value read into acres is
                     ' dropped.
                     PrintLine(1, "#!" & txtacre.Text & "!#")
-                    PrintLine(1, "#!" & CStr(eleflaw) & "!#")
-                    PrintLine(1, "#!" & CStr(eleflar) & "!#")
-                    PrintLine(1, "#!" & CStr(elegeniw) & "!#")
-                    PrintLine(1, "#!" & CStr(elegenir) & "!#")
-                    PrintLine(1, "#!" & CStr(elepiedw) & "!#")
-                    PrintLine(1, "#!" & CStr(elepiedr) & "!#")
-                    PrintLine(1, "#!" & CStr(elecheb) & "!#")
-                    PrintLine(1, "#!" & CStr(elecher) & "!#")
-                    PrintLine(1, "#!" & CStr(eleaigb) & "!#")
-                    PrintLine(1, "#!" & CStr(eleaigr) & "!#")
-                    PrintLine(1, "#!" & CStr(eleziw) & "!#")
-                    PrintLine(1, "#!" & CStr(ezr) & "!#")
-                    PrintLine(1, "#!" & CStr(ehf) & "!#")
-                    PrintLine(1, "#!" & CStr(eob) & "!#")
-                    PrintLine(1, "#!" & CStr(eiw) & "!#")
-                    PrintLine(1, "#!" & CStr(eir) & "!#")
-                    PrintLine(1, "#!" & CStr(etob) & "!#")
-                    PrintLine(1, "#!" & CStr(etow) & "!#")
+                    PrintLine(1, "#!" & sentinelles & "!#")
+                    PrintLine(1, "#!" & guerriers & "!#")
+                    PrintLine(1, "#!" & archers & "!#")
+                    PrintLine(1, "#!" & elites & "!#")
+                    PrintLine(1, "#!" & chevaux & "!#")
+                    PrintLine(1, "#!" & trebuchets & "!#")
+                    PrintLine(1, "#!" & onagres & "!#")
+                    PrintLine(1, "#!" & magie & "!#")
+                    PrintLine(1, "#!" & periode & "!#")
+                    PrintLine(1, "#!" & sctactique & "!#")
+                    PrintLine(1, "#!" & sclogistique & "!#")
+                    PrintLine(1, "#!" & genoff & "!#")
+                    PrintLine(1, "#!" & consatt & "!#")
+                    PrintLine(1, "#!" & consgen & "!#")
+                    PrintLine(1, "#!" & conschevaux & "!#")
+                    PrintLine(1, "#!" & placeforte & "!#")
+                    PrintLine(1, "#!" & consjour & "!#")
+                    PrintLine(1, "#!" & pertecons & "!#")
                     ' Fields 30 to 42 hold free acres and then the building counts. This method
                     ' writes them but never reads them back.
                     PrintLine(1, "#!" & txtacreslibres.Text & "!#")
@@ -187,35 +186,27 @@ Partial Public Class frmbatiment
                     MsgBox("Vos taux de batiments ont été enregistrés avec succès", vbOKOnly, "Enregistrement complété")
                 End If
             Case 1
-                Dim frmaides As New System.Windows.Forms.Form
-                frmaides = New aidebat
+                Dim aide As New aidebat
                 ' Show is modeless, so each click opens another help window.
-                frmaides.Show()
+                aide.Show()
         End Select
 
     End Sub
 
     Private Sub txtmaison_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtmaison.TextChanged
 
-        ' modif is an Integer compared to False, so the handler runs only while it is 0. Any other
-        ' value lets code set texts without checks or recalculation.
-        If modif = False Then
+        ' The handler runs only while modif is 0. Any other value lets code set texts without
+        ' checks or recalculation.
+        If modif = 0 Then
             ' Writing "0" here re-enters this handler. The nested call runs the checks and
             ' recalculations, then this call repeats them with the same value.
-            If txtmaison.Text = "" Then txtmaison.Text = CStr(0)
-            Dim newgp As Long
-            newgp = CLng(txtmaison.Text)
-            Dim newga As Long
-            newga = CLng(txtacre.Text)
-            Dim newgsec As Double
+            If txtmaison.Text = "" Then txtmaison.Text = "0"
             ' This is a share of all acres, not of free acres: 700 houses on 1000 acres gives 70
             ' and is refused. With 0 acres, a positive count gives infinity and is refused, while
             ' a count of 0 gives NaN and passes.
-            newgsec = (newgp / newga) * 100
-
-            If newgsec > 60 Then
+            If CLng(txtmaison.Text) / CLng(txtacre.Text) * 100 > 60 Then
                 MsgBox("Il est impossible d'avoir un pourcentage de maisons supérieur à 60%", vbOKOnly, "Taux supérieur")
-                txtmaison.Text = CStr(0)
+                txtmaison.Text = "0"
                 Exit Sub
             End If
 
@@ -227,7 +218,7 @@ Partial Public Class frmbatiment
                 MsgBox("La valeur entrée dépasse le nombre d'acre libre disponible", vbOKOnly, "Taux supérieur")
                 ' Setting the text to "0" raises TextChanged again. The nested call recalculates
                 ' with 0 before this Exit Sub returns.
-                txtmaison.Text = CStr(0)
+                txtmaison.Text = "0"
                 Exit Sub
             End If
 
@@ -245,12 +236,12 @@ Partial Public Class frmbatiment
     ''' </summary>
     Private Sub txtferme_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtferme.TextChanged
 
-        If modif = False Then
-            If txtferme.Text = "" Then txtferme.Text = CStr(0)
+        If modif = 0 Then
+            If txtferme.Text = "" Then txtferme.Text = "0"
 
             If CInt(txtferme.Text) > CLng(txtacre.Text) - (CLng(txtmaison.Text) + CLng(txtscierie.Text) + CLng(txtmine.Text) + CLng(txttemple.Text) + CLng(txtauberge.Text) + CLng(txttour.Text) + CLng(txtfort.Text) + CLng(txtforge.Text) + CLng(txtecurie.Text) + CLng(txtplaceforte.Text) + CLng(txtatelier.Text) + CLng(txtmonument.Text) + CLng(IIf(txtchateau.Text = "", 0, txtchateau.Text))) Then
                 MsgBox("La valeur entrée dépasse le nombre d'acre libre disponible", vbOKOnly, "Taux supérieur")
-                txtferme.Text = CStr(0)
+                txtferme.Text = "0"
                 Exit Sub
             End If
 
@@ -268,12 +259,12 @@ Partial Public Class frmbatiment
     ''' </summary>
     Private Sub txtscierie_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtscierie.TextChanged
 
-        If modif = False Then
-            If txtscierie.Text = "" Then txtscierie.Text = CStr(0)
+        If modif = 0 Then
+            If txtscierie.Text = "" Then txtscierie.Text = "0"
 
             If CInt(txtscierie.Text) > CLng(txtacre.Text) - (CLng(txtmaison.Text) + CLng(txtferme.Text) + CLng(txtmine.Text) + CLng(txttemple.Text) + CLng(txtauberge.Text) + CLng(txttour.Text) + CLng(txtfort.Text) + CLng(txtforge.Text) + CLng(txtecurie.Text) + CLng(txtplaceforte.Text) + CLng(txtatelier.Text) + CLng(txtmonument.Text) + CLng(IIf(txtchateau.Text = "", 0, txtchateau.Text))) Then
                 MsgBox("La valeur entrée dépasse le nombre d'acre libre disponible", vbOKOnly, "Taux supérieur")
-                txtscierie.Text = CStr(0)
+                txtscierie.Text = "0"
                 Exit Sub
 
             End If
@@ -289,12 +280,12 @@ Partial Public Class frmbatiment
     End Sub
 
     Private Sub txtmine_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtmine.TextChanged
-        If modif = False Then
-            If txtmine.Text = "" Then txtmine.Text = CStr(0)
+        If modif = 0 Then
+            If txtmine.Text = "" Then txtmine.Text = "0"
 
             If CInt(txtmine.Text) > CLng(txtacre.Text) - (CLng(txtmaison.Text) + CLng(txtferme.Text) + CLng(txtscierie.Text) + CLng(txttemple.Text) + CLng(txtauberge.Text) + CLng(txttour.Text) + CLng(txtfort.Text) + CLng(txtforge.Text) + CLng(txtecurie.Text) + CLng(txtplaceforte.Text) + CLng(txtatelier.Text) + CLng(txtmonument.Text) + CLng(IIf(txtchateau.Text = "", 0, txtchateau.Text))) Then
                 MsgBox("La valeur entrée dépasse le nombre d'acre libre disponible", vbOKOnly, "Taux supérieur")
-                txtmine.Text = CStr(0)
+                txtmine.Text = "0"
                 Exit Sub
 
             End If
@@ -313,12 +304,12 @@ Partial Public Class frmbatiment
     ''' </summary>
     Private Sub txtauberge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtauberge.TextChanged
 
-        If modif = False Then
-            If txtauberge.Text = "" Then txtauberge.Text = CStr(0)
+        If modif = 0 Then
+            If txtauberge.Text = "" Then txtauberge.Text = "0"
 
             If CInt(txtauberge.Text) > CLng(txtacre.Text) - (CLng(txtmaison.Text) + CLng(txtferme.Text) + CLng(txtscierie.Text) + CLng(txttemple.Text) + CLng(txtmine.Text) + CLng(txttour.Text) + CLng(txtfort.Text) + CLng(txtforge.Text) + CLng(txtecurie.Text) + CLng(txtplaceforte.Text) + CLng(txtatelier.Text) + CLng(txtmonument.Text) + CLng(IIf(txtchateau.Text = "", 0, txtchateau.Text))) Then
                 MsgBox("La valeur entrée dépasse le nombre d'acre libre disponible", vbOKOnly, "Taux supérieur")
-                txtauberge.Text = CStr(0)
+                txtauberge.Text = "0"
                 Exit Sub
             End If
 
@@ -333,12 +324,12 @@ Partial Public Class frmbatiment
     End Sub
 
     Private Sub txttemple_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txttemple.TextChanged
-        If modif = False Then
-            If txttemple.Text = "" Then txttemple.Text = CStr(0)
+        If modif = 0 Then
+            If txttemple.Text = "" Then txttemple.Text = "0"
 
             If CInt(txttemple.Text) > CLng(txtacre.Text) - (CLng(txtmaison.Text) + CLng(txtferme.Text) + CLng(txtscierie.Text) + CLng(txtauberge.Text) + CLng(txtmine.Text) + CLng(txttour.Text) + CLng(txtfort.Text) + CLng(txtforge.Text) + CLng(txtecurie.Text) + CLng(txtplaceforte.Text) + CLng(txtatelier.Text) + CLng(txtmonument.Text) + CLng(IIf(txtchateau.Text = "", 0, txtchateau.Text))) Then
                 MsgBox("La valeur entrée dépasse le nombre d'acre libre disponible", vbOKOnly, "Taux supérieur")
-                txttemple.Text = CStr(0)
+                txttemple.Text = "0"
                 Exit Sub
             End If
 

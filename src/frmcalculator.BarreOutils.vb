@@ -213,86 +213,84 @@ Partial Public Class frmcalculator
                 pansiege.BringToFront()
             Case 3
                 ' Each click opens a new window, and earlier ones stay open.
-                Dim frmbatoz As New Form
-                frmbatoz = New frmbatiment
-                frmbatoz.Show()
+                Dim batiments As New frmbatiment
+                batiments.Show()
             Case 5
                 pancolle.BringToFront()
             Case 6
-                Dim frmprofile As New Form
-                frmprofile = New frmprofil
-                frmprofile.Show()
+                Dim profil As New frmprofil
+                profil.Show()
             Case 7
                 Dim ok As Integer
                 ' The save runs only when the answer is Yes.
                 ok = MsgBox("Voulez-vous actualiser vos informations de bases avec les informations actuelles ", MsgBoxStyle.YesNo, "Enregistrement des infos de bases")
                 If ok = vbYes Then
-                    Dim sctact, nombre_change As Integer
-                    Dim nombre_loyaute2 As Integer
-                    Dim sclogis, nombre_professionnel As Integer
-                    Dim champion, neutralite, nombre_neutralite As Integer
-                    Dim nom, prenom, batiment1, batiment2, batiment3, batiment5, batiment6, bataille As String
-                    Dim rien, general_defo As Integer
-                    Dim nombre_patriot, nombre_loyaute As Integer
-                    Dim nombre_noble, nombre_adaptatif As Integer
-                    Dim tool, batiment As String
+                    Dim maison, temple As Integer
+                    Dim tour As Integer
+                    Dim mine, fort As Integer
+                    Dim ferme, scierie, forge As Integer
+                    Dim usager, style, provenance, seigneur, seigneurie, sexe, url, comgen As String
+                    Dim i, acreslibres As Integer
+                    Dim auberge, ecurie As Integer
+                    Dim placeforte, chateau As Integer
+                    Dim chaine, comroy As String
                     Try
                         FileOpen(1, "profilh.dat", OpenMode.Input)
-                        For rien = 1 To 42
+                        For i = 1 To 42
                             ' A whole line is one field, commas included.
-                            tool = LineInput(1)
+                            chaine = LineInput(1)
                             ' Each line is stored as "#!value!#", and both markers are stripped
                             ' before use.
-                            tool = Replace(tool, "!#", "")
-                            tool = Replace(tool, "#!", "")
+                            chaine = Replace(chaine, "!#", "")
+                            chaine = Replace(chaine, "#!", "")
 
-                            Select Case rien
+                            Select Case i
                                 Case 1
-                                    nom = tool
+                                    usager = chaine
                                 Case 2
-                                    prenom = tool
+                                    style = chaine
                                 Case 3
-                                    bataille = tool
+                                    comgen = chaine
                                 Case 4
-                                    batiment = tool
+                                    comroy = chaine
                                 Case 5
-                                    batiment5 = tool
+                                    sexe = chaine
                                 Case 6
-                                    batiment6 = tool
+                                    url = chaine
                                 Case 7
-                                    batiment1 = tool
+                                    provenance = chaine
                                 Case 8
-                                    batiment2 = tool
+                                    seigneur = chaine
                                 Case 9
-                                    batiment3 = tool
+                                    seigneurie = chaine
                                 Case 30
                                     ' Assigning to an Integer throws on a non-numeric entry, and
                                     ' the Catch then cancels the save.
-                                    general_defo = tool
+                                    acreslibres = chaine
                                 Case 31
-                                    sctact = tool
+                                    maison = chaine
                                 Case 32
-                                    champion = tool
+                                    ferme = chaine
                                 Case 33
-                                    neutralite = tool
+                                    scierie = chaine
                                 Case 34
-                                    sclogis = tool
+                                    mine = chaine
                                 Case 35
-                                    nombre_patriot = tool
+                                    auberge = chaine
                                 Case 36
-                                    nombre_change = tool
+                                    temple = chaine
                                 Case 37
-                                    nombre_loyaute2 = tool
+                                    tour = chaine
                                 Case 38
-                                    nombre_professionnel = tool
+                                    fort = chaine
                                 Case 39
-                                    nombre_neutralite = tool
+                                    forge = chaine
                                 Case 40
-                                    nombre_loyaute = tool
+                                    ecurie = chaine
                                 Case 41
-                                    nombre_noble = tool
+                                    placeforte = chaine
                                 Case 42
-                                    nombre_adaptatif = tool
+                                    chateau = chaine
                             End Select
 
                         Next
@@ -314,15 +312,15 @@ Partial Public Class frmcalculator
                     ' order must stay in step with the reading loop above: positions 1 to 9 first,
                     ' then 20 lines from the form (positions 10 to 29), then positions 30 to 42.
                     FileOpen(1, "profilh.dat", OpenMode.Output)
-                    PrintLine(1, "#!" & nom & "!#")
-                    PrintLine(1, "#!" & prenom & "!#")
-                    PrintLine(1, "#!" & bataille & "!#")
-                    PrintLine(1, "#!" & batiment & "!#")
-                    PrintLine(1, "#!" & batiment5 & "!#")
-                    PrintLine(1, "#!" & batiment6 & "!#")
-                    PrintLine(1, "#!" & batiment1 & "!#")
-                    PrintLine(1, "#!" & batiment2 & "!#")
-                    PrintLine(1, "#!" & batiment3 & "!#")
+                    PrintLine(1, "#!" & usager & "!#")
+                    PrintLine(1, "#!" & style & "!#")
+                    PrintLine(1, "#!" & comgen & "!#")
+                    PrintLine(1, "#!" & comroy & "!#")
+                    PrintLine(1, "#!" & sexe & "!#")
+                    PrintLine(1, "#!" & url & "!#")
+                    PrintLine(1, "#!" & provenance & "!#")
+                    PrintLine(1, "#!" & seigneur & "!#")
+                    PrintLine(1, "#!" & seigneurie & "!#")
                     PrintLine(1, "#!" & cboraceatt.SelectedIndex & "!#")
                     PrintLine(1, "#!" & txtacreatt.Text & "!#")
                     PrintLine(1, "#!" & txtsentatt.Text & "!#")
@@ -343,26 +341,25 @@ Partial Public Class frmcalculator
                     PrintLine(1, "#!" & txtplaceforte.Text & "!#")
                     PrintLine(1, "#!" & txtconsjour.Text & "!#")
                     PrintLine(1, "#!" & txtpertecons.Text & "!#")
-                    PrintLine(1, "#!" & general_defo & "!#")
-                    PrintLine(1, "#!" & sctact & "!#")
-                    PrintLine(1, "#!" & champion & "!#")
-                    PrintLine(1, "#!" & neutralite & "!#")
-                    PrintLine(1, "#!" & sclogis & "!#")
-                    PrintLine(1, "#!" & nombre_patriot & "!#")
-                    PrintLine(1, "#!" & nombre_change & "!#")
-                    PrintLine(1, "#!" & nombre_loyaute2 & "!#")
-                    PrintLine(1, "#!" & nombre_professionnel & "!#")
-                    PrintLine(1, "#!" & nombre_neutralite & "!#")
-                    PrintLine(1, "#!" & nombre_loyaute & "!#")
-                    PrintLine(1, "#!" & nombre_noble & "!#")
-                    PrintLine(1, "#!" & nombre_adaptatif & "!#")
+                    PrintLine(1, "#!" & acreslibres & "!#")
+                    PrintLine(1, "#!" & maison & "!#")
+                    PrintLine(1, "#!" & ferme & "!#")
+                    PrintLine(1, "#!" & scierie & "!#")
+                    PrintLine(1, "#!" & mine & "!#")
+                    PrintLine(1, "#!" & auberge & "!#")
+                    PrintLine(1, "#!" & temple & "!#")
+                    PrintLine(1, "#!" & tour & "!#")
+                    PrintLine(1, "#!" & fort & "!#")
+                    PrintLine(1, "#!" & forge & "!#")
+                    PrintLine(1, "#!" & ecurie & "!#")
+                    PrintLine(1, "#!" & placeforte & "!#")
+                    PrintLine(1, "#!" & chateau & "!#")
                     FileClose(1)
                     MsgBox("Vos paramètres personnels ont été enregistrés avec succès", , "Enregistrement complété")
                 End If
             Case 8
-                Dim frm As New Form
-                frm = New frmpropos
-                frm.Show()
+                Dim propos As New frmpropos
+                propos.Show()
             ' Tag 4 and any tag not listed land here.
             Case Else
                 'La panneau panconstr doit se trouver sur le devant et être visible

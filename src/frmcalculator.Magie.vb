@@ -385,9 +385,8 @@ Partial Public Class frmcalculator
             ' give a limit of 2500. The check is skipped while the acre box is empty.
             If (CLng(txtgenoff.Text) > CLng(txtacreatt.Text) * 10) Then
                 Dim Msg As Integer = MsgBox("Le nombre de points entrés pour votre général offensif excède la limite qu'il peut utiliser. La limite est de " & CStr(CLng(txtacreatt.Text) * 10) & " soit 10 points par acres. Voulez-vous mettre le nombre de points maximun permis immédiatement?", MsgBoxStyle.YesNo, "Limite du général offensif excédé")
-                ' 6 is the Yes answer of a YesNo MsgBox. On No the value above the limit is kept
-                ' and passed on as is.
-                If Msg = 6 Then
+                ' On No the value above the limit is kept and passed on as is.
+                If Msg = vbYes Then
                     ' Writing the capped value re-raises TextChanged. The nested call is within
                     ' the limit, so it does not prompt again, and it recomputes the totals.
                     txtgenoff.Text = CStr(CLng(txtacreatt.Text) * 10)

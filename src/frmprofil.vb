@@ -95,8 +95,8 @@ Public Class frmprofil
         choice = MsgBox("Le fait de modifier votre profil dans Ralnonix va réinitialiser à zéro vos informations de base? Voulez-vous continuer?", MsgBoxStyle.YesNo, "Enregistrement des infos de bases")
 
 
-        ' 6 is the Yes answer; any other answer leaves the file unchanged.
-        If choice = 6 Then
+        ' Any other answer than Yes leaves the file unchanged.
+        If choice = vbYes Then
 
 
             'Control de l'usager 
