@@ -170,7 +170,7 @@ Private Sub txtbonusroylycan_TextChanged(ByVal sender As Object, ByVal e As Syst
 		txtchance.Text = arrayjoueur(1).calculerchance(txttotaldef.Text, txttotalatt.Text)
 	End Sub
 
-	Private Sub chksombre_CheckedChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles chksombre.CheckedChanged
+	Private Sub chksombre_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chksombre.CheckedChanged
 		If chksombre.CheckState = CheckState.Checked Then : arrayjoueur(0).roy_sombre = 1
 		Else : arrayjoueur(0).roy_sombre = 0
 		End If

@@ -15,7 +15,7 @@ Partial Public Class frmcalculator
 
 
         'info races
-        Dim trace As clsrace
+        Dim nain As clsrace
         Dim orc As clsrace
         Dim elfenoir As clsrace
         Dim hobbit As clsrace
@@ -37,7 +37,7 @@ Partial Public Class frmcalculator
         amazone = New clsrace("Amazone", 4, 1, 3, 7, 1, 4, 2, 8, "Valkyrie", 3, 3)
         orc = New clsrace("Orc", 4, 3, 3, 3, 4, 5, 2, 12, "Troll", 1)
         humain = New clsrace("Humain", 4, 1, 3, 6, 1, 4, 2, 10, "Paladin", 1, 1)
-        trace = New clsrace("Nain", 4, 1, 3, 8, 1, 4, 2, 9, "Nain", 1)
+        nain = New clsrace("Nain", 4, 1, 3, 8, 1, 4, 2, 9, "Nain", 1)
         centaure = New clsrace("Centaure", 4, 1, 3, 6, 1, 4, 2, 11, "Dryad", 1)
         cyclope = New clsrace("Cyclope", 4, 2, 3, 4, 1, 7, 2, 14, "Golem", 1)
         morts = New clsrace("Morts-vivants", 4, 1, 3, 0, 1, 4, 2, 15, "Vampire", 1)
@@ -60,7 +60,7 @@ Partial Public Class frmcalculator
         arrayrace(7) = hobbit
         arrayrace(8) = humain
         arrayrace(9) = morts
-        arrayrace(10) = trace
+        arrayrace(10) = nain
         arrayrace(11) = orc
         arrayrace(12) = lycan
         arrayrace(13) = elfedesbois
@@ -153,8 +153,8 @@ Partial Public Class frmcalculator
         weblink.Links.Add(0, 20, "www.ralnonix.com")
 
         'pendant loading des éléments
-        imgcercleatt.Image = lstimacerlce.Images.Item(0)
-        imgcercledef.Image = lstimacerlce.Images.Item(0)
+        imgcercleatt.Image = lstimacercle.Images.Item(0)
+        imgcercledef.Image = lstimacercle.Images.Item(0)
         imgtypeatt.Image = lstimatype.Images.Item(0)
         imgtypedef.Image = lstimatype.Images.Item(5)
         imgraceatt.Image = lstimarace.Images.Item(0)

@@ -713,15 +713,15 @@ Partial Public Class frmcalculator
         Me.lstimatool.Images.SetKeyName(6, "")
         Me.lstimatool.Images.SetKeyName(7, "")
         Me.lstimatool.Images.SetKeyName(8, "")
-        'lstimacerlce
-        Me.lstimacerlce.ImageStream = CType(resources.GetObject("lstimacerlce.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.lstimacerlce.TransparentColor = System.Drawing.Color.Transparent
-        Me.lstimacerlce.Images.SetKeyName(0, "")
-        Me.lstimacerlce.Images.SetKeyName(1, "")
-        Me.lstimacerlce.Images.SetKeyName(2, "")
-        Me.lstimacerlce.Images.SetKeyName(3, "")
-        Me.lstimacerlce.Images.SetKeyName(4, "")
-        Me.lstimacerlce.Images.SetKeyName(5, "")
+        'lstimacercle
+        Me.lstimacercle.ImageStream = CType(resources.GetObject("lstimacercle.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.lstimacercle.TransparentColor = System.Drawing.Color.Transparent
+        Me.lstimacercle.Images.SetKeyName(0, "")
+        Me.lstimacercle.Images.SetKeyName(1, "")
+        Me.lstimacercle.Images.SetKeyName(2, "")
+        Me.lstimacercle.Images.SetKeyName(3, "")
+        Me.lstimacercle.Images.SetKeyName(4, "")
+        Me.lstimacercle.Images.SetKeyName(5, "")
         'lstimatype
         Me.lstimatype.ImageStream = CType(resources.GetObject("lstimatype.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.lstimatype.TransparentColor = System.Drawing.Color.Transparent

@@ -354,7 +354,7 @@ Partial Public Class frmcalculator
         Me.Label89 = New System.Windows.Forms.Label
         Me.txtcb = New System.Windows.Forms.TextBox
         Me.lstimatool = New System.Windows.Forms.ImageList(Me.components)
-        Me.lstimacerlce = New System.Windows.Forms.ImageList(Me.components)
+        Me.lstimacercle = New System.Windows.Forms.ImageList(Me.components)
         Me.lstimatype = New System.Windows.Forms.ImageList(Me.components)
         Me.lstimarace = New System.Windows.Forms.ImageList(Me.components)
         Me.tbcalculateur = New System.Windows.Forms.ToolBar

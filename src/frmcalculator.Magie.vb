@@ -78,7 +78,7 @@ Partial Public Class frmcalculator
             chkMetoilebrillante.Enabled = True
             chkMpaladin.Enabled = True
         End If
-        imgcercleatt.Image = lstimacerlce.Images.Item(cbomagieatt.SelectedIndex)
+        imgcercleatt.Image = lstimacercle.Images.Item(cbomagieatt.SelectedIndex)
 
     End Sub
      ''' <summary>
@@ -167,7 +167,7 @@ Partial Public Class frmcalculator
         ' This comes after the reset and the circle checks, so race 4 keeps the black wall
         ' available whatever circle is chosen.
         If arrayjoueur(1).Type_race = 4 Then chkMmurnoir.Enabled = True
-        imgcercledef.Image = lstimacerlce.Images.Item(cbomagiedef.SelectedIndex)
+        imgcercledef.Image = lstimacercle.Images.Item(cbomagiedef.SelectedIndex)
     End Sub
 
     Private Sub chkMmurair_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkMmurair.CheckedChanged

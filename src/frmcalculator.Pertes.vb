@@ -162,7 +162,7 @@ Partial Public Class frmcalculator
     ''' Armures and Voleurs are read with a two-space end marker; the other counts use a single
     ''' space. Any non-numeric result lands in the Catch.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsom.Click
+    Private Sub cmdsom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsom.Click
         Try
             lbldefendeur.Text = "" : lbldefendeur.Text = lbldefendeur.Text & rechercher_valeur("Seigneurie:", "Race:", txtsom.Text)
 
@@ -236,7 +236,7 @@ Partial Public Class frmcalculator
     ''' disabled and the total box is made editable. When unchecked, the total and the win chance
     ''' are rebuilt from the fields.
     ''' </summary>
-    Private Sub man_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles an1.CheckedChanged
+    Private Sub an1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles an1.CheckedChanged
         If an1.Checked = True Then
             txttotaldef.ReadOnly = False
             txtelitedef.Enabled = False

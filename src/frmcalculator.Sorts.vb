@@ -65,10 +65,10 @@ Partial Public Class frmcalculator
             ' 30 or 20.
             R = CSng((pm / 4) / A)
             If R > 20 And chkMpaladin.CheckState = CheckState.Unchecked Then
-                R = CSng("20")
+                R = 20
             End If
             If R > 30 And chkMpaladin.CheckState = CheckState.Checked Then
-                R = CSng("30")
+                R = 30
             End If
             txtmageattpc.Text = CStr(CLng(R))
         End If
@@ -268,7 +268,7 @@ Partial Public Class frmcalculator
     ''' and 1 or 0 otherwise. They are display only; the total comes from calculertotalpointdef with
     ''' sort_humain.
     ''' </summary>
-    Private Sub selfebois_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shumain.CheckedChanged
+    Private Sub shumain_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shumain.CheckedChanged
         If shumain.CheckState = CheckState.Checked Then
             arrayjoueur(1).sort_humain = 1
             txtpaysan.Enabled = True

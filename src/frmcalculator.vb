@@ -141,7 +141,7 @@ Partial Public Class frmcalculator
     ''' supplies images to whatever reads from it. Images are addressed by index or key, so
     ''' reordering the list changes which picture a given index yields.
     ''' </summary>
-    Friend WithEvents lstimacerlce As System.Windows.Forms.ImageList
+    Friend WithEvents lstimacercle As System.Windows.Forms.ImageList
     Friend WithEvents lstimatype As System.Windows.Forms.ImageList
     Friend WithEvents imgtypedef As System.Windows.Forms.PictureBox
     Friend WithEvents lstimarace As System.Windows.Forms.ImageList

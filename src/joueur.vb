@@ -167,9 +167,9 @@ Public Class joueur
             mGenieGuerrier = Value
         End Set
     End Property
-    Public Property GenisVSGargouille() As Integer
+    Public Property GenieVSGargouille() As Integer
         Get
-            GenisVSGargouille = mGenieVsGargouille
+            GenieVSGargouille = mGenieVsGargouille
         End Get
         Set(ByVal Value As Integer)
             mGenieVsGargouille = Value
@@ -932,8 +932,8 @@ Public Class joueur
     ''' </summary>
     Public Function calculertotalpointdef(ByVal objrace As clsrace, ByVal type As Integer, ByVal elite As String, ByVal archer As String, ByVal sentinelle As String, ByVal guerrier As String, ByVal chevaux As String, ByVal paysan As String, ByVal mendiant As String, ByVal acredef As String, ByVal acreatt As String, ByVal voleur As String, ByVal expmage As String, ByVal Armure As String) As String
         Dim totalpoint As Long
-        Dim tempguerrier As Long
-        Dim points_en_defense_acres_cibles As Single
+        Dim ecartacres As Long
+        Dim seuil_acres_cibles As Single
         Dim tempArmure As Long
         ' Empty acre fields count as 0, which keeps the acre-gap tiers from firing.
         If acreatt = "" Then
@@ -1058,31 +1058,31 @@ Public Class joueur
 
             ' acreatt minus 30% of itself: 1000 gives a threshold of 700. The Single is rounded by
             ' CLng for the comparison.
-            points_en_defense_acres_cibles = CLng(acreatt) - CLng(CLng(acreatt) * 0.3)
+            seuil_acres_cibles = CLng(acreatt) - CLng(CLng(acreatt) * 0.3)
 
-            If CLng(acredef) < CLng(points_en_defense_acres_cibles) Then
-                tempguerrier = CLng(acreatt) - CLng(acredef)
-                totalpoint = totalpoint + (tempguerrier * 10)
-
-
-            End If
-
-            points_en_defense_acres_cibles = CLng(acreatt) - CLng(CLng(acreatt) * 0.4)
-
-
-            If CLng(acredef) < CLng(points_en_defense_acres_cibles) Then
-                tempguerrier = CLng(acreatt) - CLng(acredef)
-                totalpoint = totalpoint + (tempguerrier * 25)
+            If CLng(acredef) < CLng(seuil_acres_cibles) Then
+                ecartacres = CLng(acreatt) - CLng(acredef)
+                totalpoint = totalpoint + (ecartacres * 10)
 
 
             End If
 
+            seuil_acres_cibles = CLng(acreatt) - CLng(CLng(acreatt) * 0.4)
 
-            points_en_defense_acres_cibles = CLng(acreatt) - CLng(CLng(acreatt) * 0.5)
 
-            If CLng(acredef) < CLng(points_en_defense_acres_cibles) Then
-                tempguerrier = CLng(acreatt) - CLng(acredef)
-                totalpoint = totalpoint + (tempguerrier * 50)
+            If CLng(acredef) < CLng(seuil_acres_cibles) Then
+                ecartacres = CLng(acreatt) - CLng(acredef)
+                totalpoint = totalpoint + (ecartacres * 25)
+
+
+            End If
+
+
+            seuil_acres_cibles = CLng(acreatt) - CLng(CLng(acreatt) * 0.5)
+
+            If CLng(acredef) < CLng(seuil_acres_cibles) Then
+                ecartacres = CLng(acreatt) - CLng(acredef)
+                totalpoint = totalpoint + (ecartacres * 50)
 
             End If
         End If
@@ -1148,7 +1148,7 @@ Public Class joueur
     ''' </summary>
     Public Function calculermin(ByVal acredef As String, ByVal acreatt As String, ByVal type As Integer) As String
         Dim tauxbase As Single
-        Dim timparabole As Single
+        Dim tauxinitial As Single
         Dim sommeparabole As Single
         Dim mingain As Long
         Dim lngacredef As Long
@@ -1237,20 +1237,20 @@ Public Class joueur
             ' Keeps the uncut ratio so each threshold below tests the original value. If the
             ' thresholds tested tauxajuster, one cut could push it past the next threshold: r =
             ' 0.7 cut to 0.28 would also pass the 0.6 and 0.4 tests.
-            timparabole = tauxajuster
+            tauxinitial = tauxajuster
             ' The target is smaller than the attacker. The cap becomes the unmodified base rate,
             ' and the rate is scaled by r. r itself loses 60% at each of 0.8, 0.6 and 0.4, and the
             ' cuts add up. With a base of 8: r = 0.9 gives 7.2, r = 0.7 gives 0.28*8 = 2.24, r =
             ' 0.5 gives 0.08*8 = 0.64, and r = 0.3 gives 0.0192*8, about 0.15.
             If tauxajuster < 1 Then
                 sommeparabole = tauxbase
-                If timparabole <= 0.8 Then
+                If tauxinitial <= 0.8 Then
                     tauxajuster = tauxajuster - (tauxajuster * 0.6)
                 End If
-                If timparabole <= 0.6 Then
+                If tauxinitial <= 0.6 Then
                     tauxajuster = tauxajuster - (tauxajuster * 0.6)
                 End If
-                If timparabole <= 0.4 Then
+                If tauxinitial <= 0.4 Then
                     tauxajuster = tauxajuster - (tauxajuster * 0.6)
                 End If
                 tauxbase = tauxbase * tauxajuster
@@ -1336,7 +1336,7 @@ Public Class joueur
     ''' </summary>
     Public Function calculermax(ByVal acredef As String, ByVal acreatt As String, ByVal type As Integer) As String
         Dim tauxbasemax As Single
-        Dim timparabole As Single
+        Dim tauxinitial As Single
         Dim sommeparabole As Single
         Dim maxgain As Long
         Dim lngacredef As Long
@@ -1415,18 +1415,18 @@ Public Class joueur
 
         If lngacreatt <> 0 Then
             tauxajuster = lngacredef / lngacreatt
-            timparabole = tauxajuster
+            tauxinitial = tauxajuster
             ' These are the same cumulative ratio cuts as in calculermin. r = 0.5 with a base of
             ' 12 gives 0.96.
-            If timparabole < 1 Then
+            If tauxinitial < 1 Then
                 sommeparabole = tauxbasemax
-                If timparabole <= 0.8 Then
+                If tauxinitial <= 0.8 Then
                     tauxajuster = tauxajuster - (tauxajuster * 0.6)
                 End If
-                If timparabole <= 0.6 Then
+                If tauxinitial <= 0.6 Then
                     tauxajuster = tauxajuster - (tauxajuster * 0.6)
                 End If
-                If timparabole <= 0.4 Then
+                If tauxinitial <= 0.4 Then
                     tauxajuster = tauxajuster - (tauxajuster * 0.6)
                 End If
                 tauxbasemax = tauxbasemax * tauxajuster
