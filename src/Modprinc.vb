@@ -20,7 +20,7 @@ Module Modprinc
         ' reached.
         For Each c As Control In pan.Controls
             ' Only check boxes whose name contains "chkM" are touched.
-            If c.GetType.Name = "CheckBox" And c.Name.ToString.IndexOf("chkM") <> -1 Then
+            If c.GetType.Name = "CheckBox" And c.Name.IndexOf("chkM") <> -1 Then
                 c.Enabled = etat
 
                 chkbox = c

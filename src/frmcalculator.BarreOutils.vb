@@ -84,15 +84,15 @@ Partial Public Class frmcalculator
         ' Skipped when acres are 0, which avoids a division by zero. txtfort then keeps its
         ' previous value.
         If CLng(txtacredef.Text) <> 0 Then
-            Dim conversion As Long = txtfortunité.Text
-            Dim conversion2 As Long = txtacredef.Text
+            Dim fortunite As Long = txtfortunité.Text
+            Dim acres As Long = txtacredef.Text
             Dim resultat As Single
             ' Race type 10 uses a factor of 4 and the others use 3. For example, fortune 500 over
             ' 100 acres gives 2000 for race 10 and 1500 otherwise.
             If arrayjoueur(1).Type_race = 10 Then
-                resultat = conversion / conversion2 * 100 * 4
+                resultat = fortunite / acres * 100 * 4
             Else
-                resultat = conversion / conversion2 * 100 * 3
+                resultat = fortunite / acres * 100 * 3
             End If
             ' CLng rounds the Single to the nearest whole number, sending halves to the even
             ' neighbour.
@@ -118,13 +118,13 @@ Partial Public Class frmcalculator
         ' Same computation as in txtacredef_TextChanged, so both must change together. Only
         ' txtfort is refreshed here, not the totals.
         If CLng(txtacredef.Text) <> 0 Then
-            Dim conversion As Long = txtfortunité.Text
-            Dim conversion2 As Long = txtacredef.Text
+            Dim fortunite As Long = txtfortunité.Text
+            Dim acres As Long = txtacredef.Text
             Dim resultat As Single
             If arrayjoueur(1).Type_race = 10 Then
-                resultat = conversion / conversion2 * 100 * 4
+                resultat = fortunite / acres * 100 * 4
             Else
-                resultat = conversion / conversion2 * 100 * 3
+                resultat = fortunite / acres * 100 * 3
             End If
             txtfort.Text = CLng(resultat)
         End If

@@ -110,7 +110,7 @@ Partial Public Class frmcalculator
     Private Sub cmdcb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcb.Click
         Try
         If optd.Checked Then
-            lbldefendeur.Text = "" : lbldefendeur.Text = lbldefendeur.Text & rechercher_valeur("Seigneurie", "Concentration", txtcb.Text)
+            lbldefendeur.Text = rechercher_valeur("Seigneurie", "Concentration", txtcb.Text)
             txtacredef.Text = CLng(rechercher_valeur("Acres", "acres", txtcb.Text))
             txtsentdef.Text = CLng(rechercher_valeur("Sentinelles", "Bois", txtcb.Text))
             txtguerrierdef.Text = CLng(rechercher_valeur("Guerriers", "Nourritures", txtcb.Text))
@@ -164,7 +164,7 @@ Partial Public Class frmcalculator
     ''' </summary>
     Private Sub cmdsom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsom.Click
         Try
-            lbldefendeur.Text = "" : lbldefendeur.Text = lbldefendeur.Text & rechercher_valeur("Seigneurie:", "Race:", txtsom.Text)
+            lbldefendeur.Text = rechercher_valeur("Seigneurie:", "Race:", txtsom.Text)
 
             txtsentdef.Text = CLng(rechercher_valeur_som("Sentinelles ", " ", txtsom.Text))
             txtguerrierdef.Text = CLng(rechercher_valeur_som("Guerriers", " ", txtsom.Text))

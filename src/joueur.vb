@@ -3521,7 +3521,6 @@ Public Class joueur
     ''' with no thieves, it returns -1. Non-numeric counts are 0.
     ''' </summary>
     Public Function verifierratiovoleur(ByVal type As Integer, ByVal strvoleur As String, ByVal strsent As String, ByVal strguerrier As String, ByVal strelite As String, ByVal strarcher As String) As Long
-        Dim reponse As Long
         Dim intelite As Long
         Dim intsent As Long
         Dim intguerrier As Long
@@ -3567,12 +3566,10 @@ Public Class joueur
         ' the thieves.
         If type = 4 And (Not intarcher + intelite + intsent + intguerrier <= intvoleur * 4) And intvoleur > 0 Then
 
-            reponse = intvoleur * 4
-            Return reponse
+            Return intvoleur * 4
 
         Else
-            reponse = -1
-            Return reponse
+            Return -1
         End If
 
 
