@@ -4,11 +4,6 @@ Partial Public Class frmbatiment
     'Requise par le Concepteur Windows Form
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' All controls are declared WithEvents. Assigning a different control to one of these fields
-    ''' detaches its Handles-clause handlers from the old control and attaches them to the new one.
-    ''' Setting a field to Nothing silently stops those handlers.
-    ''' </summary>
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents lstbatiment As System.Windows.Forms.ImageList
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
@@ -60,17 +55,8 @@ Partial Public Class frmbatiment
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents txtacreslibres As System.Windows.Forms.TextBox
     Friend WithEvents Label20 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' ToolBar reports clicks through its own ButtonClick event, not through the buttons. Handlers
-    ''' tell the buttons apart by comparing e.Button with btnenregistrer or btnaide.
-    ''' </summary>
     Friend WithEvents tbar1 As System.Windows.Forms.ToolBar
     Friend WithEvents lsttoolbar As System.Windows.Forms.ImageList
-    ''' <summary>
-    ''' A ToolBarButton is a component rather than a control, so it raises no Click event of its
-    ''' own. Its icon index refers to lsttoolbar only when that list is assigned as the toolbar's
-    ''' ImageList.
-    ''' </summary>
     Friend WithEvents btnenregistrer As System.Windows.Forms.ToolBarButton
     Friend WithEvents btnaide As System.Windows.Forms.ToolBarButton
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -104,27 +90,17 @@ Partial Public Class frmbatiment
     Friend WithEvents batmonument As System.Windows.Forms.PictureBox
     Friend WithEvents batatelier As System.Windows.Forms.PictureBox
 
-    ''' <summary>
-    ''' InitializeComponent must run first. Every WithEvents control field stays Nothing until then,
-    ''' so any access before that call throws a NullReferenceException.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
 
     'Form remplace la méthode Dispose pour nettoyer la liste des composants.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Components are released only when disposing is True. On the finalizer path (False), the
-        ' managed objects they hold may already be finalized and must not be touched.
         If disposing Then
-            ' components stays Nothing unless the designer code created the container, so it is
-            ' checked before Dispose is called.
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
         End If
-        ' The base call runs on both paths and comes last, so the form's own handle and child
-        ' controls are still released after components.
         MyBase.Dispose(disposing)
     End Sub
 End Class

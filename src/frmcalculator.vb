@@ -4,25 +4,9 @@ Partial Public Class frmcalculator
     Inherits System.Windows.Forms.Form
 
 #Region "Code généré par le Concepteur Windows Form"
-    ''' <summary>
-    ''' The Windows Forms designer regenerates everything in this region, so declarations edited by
-    ''' hand here can be lost; change them through the designer. This container is the usual owner
-    ''' for components that are not controls, such as the ImageList and ToolTip fields below. They
-    ''' never join a Controls collection, so disposing the form's controls does not reach them.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
-    ''' <summary>
-    ''' Every field here is Friend WithEvents. WithEvents makes each one a property to which Handles
-    ''' clauses are bound: assigning a new control rewires those handlers to it, and assigning
-    ''' Nothing detaches them. Renaming a field breaks any Handles clause or other code that names
-    ''' it. Friend lets any code in the same assembly reach the control directly.
-    ''' </summary>
     Friend WithEvents pangen As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' With no item chosen, a ComboBox reports SelectedIndex -1 and SelectedItem Nothing. This
-    ''' holds for every ComboBox declared here until a selection is made.
-    ''' </summary>
     Friend WithEvents cboraceatt As System.Windows.Forms.ComboBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents cboracedef As System.Windows.Forms.ComboBox
@@ -30,10 +14,6 @@ Partial Public Class frmcalculator
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' TextBox.Text is always a String and may be empty. Every value typed into the text boxes here
-    ''' exists only as text until the code reading it converts it.
-    ''' </summary>
     Friend WithEvents txtsentdef As System.Windows.Forms.TextBox
     Friend WithEvents txtguerrierdef As System.Windows.Forms.TextBox
     Friend WithEvents txtarcherdef As System.Windows.Forms.TextBox
@@ -136,22 +116,12 @@ Partial Public Class frmcalculator
     Friend WithEvents txtdefdieux As System.Windows.Forms.TextBox
     Friend WithEvents Label51 As System.Windows.Forms.Label
     Friend WithEvents txtchance As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' ImageList is a Component, not a Control, so it never appears on the form's surface. It only
-    ''' supplies images to whatever reads from it. Images are addressed by index or key, so
-    ''' reordering the list changes which picture a given index yields.
-    ''' </summary>
     Friend WithEvents lstimacercle As System.Windows.Forms.ImageList
     Friend WithEvents lstimatype As System.Windows.Forms.ImageList
     Friend WithEvents imgtypedef As System.Windows.Forms.PictureBox
     Friend WithEvents lstimarace As System.Windows.Forms.ImageList
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' This identifier contains a non-ASCII letter, which Visual Basic accepts. The source file
-    ''' must stay in an encoding that preserves it, or references to txtfortunité will stop matching
-    ''' the declaration.
-    ''' </summary>
     Friend WithEvents txtfortunité As System.Windows.Forms.TextBox
     Friend WithEvents Label52 As System.Windows.Forms.Label
     Friend WithEvents lblatt As System.Windows.Forms.Label
@@ -195,11 +165,6 @@ Partial Public Class frmcalculator
     Friend WithEvents Label74 As System.Windows.Forms.Label
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents Label68 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' These fields come as separate min and max boxes. Nothing in the controls themselves keeps a
-    ''' min value at or below its max. The same holds for txtacremin with txtacremax and txtdesmin
-    ''' with txtdesmax.
-    ''' </summary>
     Friend WithEvents txtelitedmax As System.Windows.Forms.TextBox
     Friend WithEvents txtarcherdmax As System.Windows.Forms.TextBox
     Friend WithEvents txtguerrierdmax As System.Windows.Forms.TextBox
@@ -220,27 +185,12 @@ Partial Public Class frmcalculator
     Friend WithEvents txtchevauxmin As System.Windows.Forms.TextBox
     Friend WithEvents Label85 As System.Windows.Forms.Label
     Friend WithEvents Label86 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' The ToolBar control keeps its buttons in its own Buttons collection, not in the form's
-    ''' Controls collection.
-    ''' </summary>
     Friend WithEvents tbcalculateur As System.Windows.Forms.ToolBar
-    ''' <summary>
-    ''' ToolBarButton is a Component, not a Control, and raises no Click event of its own. Clicks
-    ''' arrive through the ButtonClick event of tbcalculateur. There the clicked button can be told
-    ''' apart only through the event argument's Button property, for instance by comparing it with
-    ''' these fields. Each field must therefore keep referring to the instance actually placed on
-    ''' the toolbar.
-    ''' </summary>
     Friend WithEvents butmil As System.Windows.Forms.ToolBarButton
     Friend WithEvents butperte As System.Windows.Forms.ToolBarButton
     Friend WithEvents butbatiment As System.Windows.Forms.ToolBarButton
     Friend WithEvents txtpertecons As System.Windows.Forms.TextBox
     Friend WithEvents cmdperte As System.Windows.Forms.Button
-    ''' <summary>
-    ''' RadioButtons exclude one another only among siblings in the same parent container. Keep
-    ''' optvictoire and optdefaite under one parent, or both can end up checked.
-    ''' </summary>
     Friend WithEvents optvictoire As System.Windows.Forms.RadioButton
     Friend WithEvents optdefaite As System.Windows.Forms.RadioButton
     Friend WithEvents Label88 As System.Windows.Forms.Label
@@ -269,20 +219,11 @@ Partial Public Class frmcalculator
     Friend WithEvents butedit As System.Windows.Forms.ToolBarButton
     Friend WithEvents panconstr As System.Windows.Forms.Panel
     Friend WithEvents Label91 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' One ToolTip serves every control it is given text for through SetToolTip. The text is stored
-    ''' on the ToolTip, not on those controls, so replacing or disposing tt1 removes all of those
-    ''' hints at once.
-    ''' </summary>
     Friend WithEvents tt1 As System.Windows.Forms.ToolTip
     Friend WithEvents picaide1 As System.Windows.Forms.PictureBox
     Friend WithEvents picaide2 As System.Windows.Forms.PictureBox
     Friend WithEvents an1 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' The same rule holds for opta and optd: their mutual exclusion depends on sharing a parent
-    ''' container. Being declared next to GroupBox1 does not make them exclusive.
-    ''' </summary>
     Friend WithEvents opta As System.Windows.Forms.RadioButton
     Friend WithEvents optd As System.Windows.Forms.RadioButton
     Friend WithEvents pancolle As System.Windows.Forms.Panel
@@ -337,9 +278,6 @@ Partial Public Class frmcalculator
     Friend WithEvents Label112 As System.Windows.Forms.Label
     Friend WithEvents txtvoleurdef As System.Windows.Forms.TextBox
     Friend WithEvents Label114 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A LinkLabel only raises LinkClicked; nothing opens unless a handler does it.
-    ''' </summary>
     Friend WithEvents weblink As System.Windows.Forms.LinkLabel
     Friend WithEvents txtdesmax As System.Windows.Forms.TextBox
     Friend WithEvents txtdesmin As System.Windows.Forms.TextBox
