@@ -733,7 +733,7 @@ Public Class joueur
              Or Not IsNumeric(mur) Or Not IsNumeric(onagre) _
              Or Not IsNumeric(trebuchet) Or Not IsNumeric(ballis) Then
 
-            MsgBox("Valeur non-numérique dans un champ critique", 0, "Erreur de données")
+            MsgBox("Valeur non-numérique dans un champ critique", vbOKOnly, "Erreur de données")
             Exit Function
         End If
         maxsent = sentinelle
