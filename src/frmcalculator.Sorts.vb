@@ -264,9 +264,8 @@ Partial Public Class frmcalculator
     End Sub
 
     ''' <summary>
-    ''' This handles shumain despite its name. The labels show 1.5 or 0.5 in battle type index 1,
-    ''' and 1 or 0 otherwise. They are display only; the total comes from calculertotalpointdef with
-    ''' sort_humain.
+    ''' The labels show 1.5 or 0.5 in battle type index 1, and 1 or 0 otherwise. They are display
+    ''' only; the total comes from calculertotalpointdef with sort_humain.
     ''' </summary>
     Private Sub shumain_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shumain.CheckedChanged
         If shumain.CheckState = CheckState.Checked Then
